@@ -12,7 +12,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 
-    Private Declare Function GetDeviceCaps Lib "gdi32.dll" (ByVal hdc As IntPtr, ByVal capIndex As Integer) As Integer
 
 
 

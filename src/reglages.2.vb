@@ -5,7 +5,7 @@ Partial Public Class reglages
     ''' Runs when the settings window closes. It writes every value to the user's settings and
     ''' pushes the same values to the main window, so the two stay in step without a reload.
     ''' </summary>
-    Private Sub reglages_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub reglages_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         ' When the main window has set this flag, nothing is saved and the main window keeps its
         ' current values.
         If Form1.RESTAURE_EXIT Then Exit Sub

@@ -5,7 +5,7 @@ Partial Public Class reglages
 
     ' paramètres (informations + fichiers)
     '------------------------------------------------ LOAD ------------------------------------------------
-    Private Sub reglages_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub reglages_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' Centres this window over Form1 as Form1.Left + (Form1.Width - Me.Width) / 2. With Left
         ' 100, Width 800 and this form 400 wide: (800 + 200 - 400) / 2 = 300.
         Me.Left = (Form1.Width + 2 * Form1.Left - Me.Width) / 2

@@ -1,0 +1,3 @@
+Public Class CommanderPro
+    Inherits System.Windows.Forms.Form
+End Class

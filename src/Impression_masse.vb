@@ -1,0 +1,3 @@
+Public Class Impression_masse
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class historique
+    Inherits System.Windows.Forms.Form
+End Class

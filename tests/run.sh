@@ -1,0 +1,13 @@
+#!/usr/bin/env bash
+# Builds the program and its tests, then runs them as a new user (an empty HOME of their own)
+# under Mono and a virtual display.
+set -euo pipefail
+cd "$(dirname "$0")/.."
+export DOTNET_CLI_HOME="${DOTNET_CLI_HOME:-$HOME}"
+export NUGET_PACKAGES="${NUGET_PACKAGES:-$HOME/.nuget/packages}"
+export DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
+dotnet build tests/CHEQUEEXPRESS.Tests -nologo -v q
+user_home=$(mktemp -d)
+trap 'rm -rf "$user_home"' EXIT
+HOME="$user_home" MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" \
+  dotnet test tests/CHEQUEEXPRESS.Tests --no-build -nologo "$@"
