@@ -3,8 +3,4 @@ Partial Public Class Form1
 
     Public Sub supprimer_reg(ByVal valeur As String, ByVal application As String, ByVal section As String, ByVal prefixe As String)
     End Sub
-    Public Sub Lancer_Apercu_mini()
-    End Sub
-    Public Sub Lancer_Apercu_enveloppe_mini()
-    End Sub
 End Class

@@ -439,8 +439,9 @@ Partial Class Form1
         Me.TabPage1.Controls.Add(Me.Button4)
         Me.TabPage1.Controls.Add(Me.TextChiffre)
         Me.ComboBanque.Items.AddRange(New Object() {"Caisse d'épargne", "La Banque Postale", "Crédit Agricole", "LCL", "BNP PARIBAS", "Socièté Générale", "Crédit Mutuel", "CIC", "Banque Populaire", "Banque Courtois", "CESU (emp. service)", "Format adaptable 1", "Format adaptable 2"})
-        Me.ComboBox3.Items.AddRange(New Object() {"DL 110 x 220"})
-        Me.NumericUpDown1.Maximum = 1000 : Me.NumericUpDown2.Maximum = 1000
+        Me.ComboBox3.Items.AddRange(New Object() {"DL (220 x 110 mm)", "C6 (162 x 114 mm)", "C5 (229 x 162 mm)", "C4 (324 x 229 mm)", "C6/C5 (229 x 114 mm)"})
+        Me.NumericUpDown1.Minimum = 10 : Me.NumericUpDown1.Maximum = 500 : Me.NumericUpDown2.Minimum = 10 : Me.NumericUpDown2.Maximum = 500
+        Me.CBNbCopies.Minimum = 1 : Me.CBNbCopies2.Minimum = 1 : Me.CBNbCopies3.Minimum = 1
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.MenuStrip1)
     End Sub
