@@ -605,7 +605,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
     End Sub
 

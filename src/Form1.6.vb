@@ -394,7 +394,7 @@ Partial Public Class Form1
     End Function
 
     Private Sub ComboDest1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboDest1.SelectedIndexChanged
-
+        Lancer_Apercu_enveloppe_mini()
     End Sub
 
     Private Sub ComboDest1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ComboDest1.KeyPress

@@ -1,6 +1,334 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' Removes the list entry whose value it is from the settings keys prefixe &amp; Str(i) (1 to
+    ''' 100) that Form1_Load reads back. Only the first key holding it goes, as Items.Remove takes
+    ''' only the first item.
+    ''' </summary>
     Public Sub supprimer_reg(ByVal valeur As String, ByVal application As String, ByVal section As String, ByVal prefixe As String)
+        Dim i As Integer
+        For i = 1 To 100
+            If GetSetting(application, section, prefixe & Str(i), "") = valeur Then
+                DeleteSetting(application, section, prefixe & Str(i))
+                Exit For
+            End If
+        Next
     End Sub
+
+#Region "Chèque"
+
+    ''' <summary>
+    ''' Shows OpenFileDialog1 for an image and returns the file chosen, or "" when cancelled.
+    ''' </summary>
+    Private Function ChoisirImage() As String
+        OpenFileDialog1.FileName = ""
+        OpenFileDialog1.Filter = "Images|*.bmp;*.jpg;*.jpeg;*.gif;*.png|Tous les fichiers|*.*"
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            Return OpenFileDialog1.FileName
+        End If
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' The signature of the front and of the back is one image, kept under ima/ima, so both
+    ''' buttons show it in both picture boxes. A file that is no image leaves them as they were.
+    ''' </summary>
+    Private Sub Charger_Click(sender As Object, e As EventArgs) Handles Charger.Click, Button8.Click
+        Dim cheminImage As String = ChoisirImage()
+        If cheminImage = "" Then Exit Sub
+        Try
+            PictureBox1.Image = Image.FromFile(cheminImage)
+            PictureBox4.Image = Image.FromFile(cheminImage)
+            SaveSetting("AppNames", "ima", "ima", cheminImage)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
+        SaveSetting("AppNames", "ima", "impima", If(CheckBox1.Checked, "1", "0"))
+    End Sub
+
+    ''' <summary>
+    ''' Both buttons raise it when the choice moves, the one unticked first; the state read is
+    ''' RadioButtonVert's, already final.
+    ''' </summary>
+    Private Sub RadioButtonVert_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButtonVert.CheckedChanged, RadioButtonHoriz.CheckedChanged
+        IMPRESSIONVERTICALE = If(RadioButtonVert.Checked, 1, 0)
+        PictureBoxVert.Visible = RadioButtonVert.Checked
+        PictureBoxHoriz.Visible = Not RadioButtonVert.Checked
+        SaveSetting("AppNames", "gen", "impv", CStr(IMPRESSIONVERTICALE))
+    End Sub
+
+    ''' <summary>
+    ''' Lets through digits, editing keys and one decimal comma; a point is taken as the comma.
+    ''' </summary>
+    Private Sub TextChiffre_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextChiffre.KeyPress
+        If e.KeyChar = "."c Then e.KeyChar = ","c
+        If Char.IsDigit(e.KeyChar) Or Char.IsControl(e.KeyChar) Then Exit Sub
+        If e.KeyChar = ","c And Not TextChiffre.Text.Contains(",") Then Exit Sub
+        e.Handled = True
+    End Sub
+
+    ''' <summary>
+    ''' The amount in words, units then cents, with the currency names of the settings: singular
+    ''' for one, plural above. 1250,50 gives "mille deux cent cinquante euros et cinquante
+    ''' centimes"; no cents, no cents part; an empty or zero amount leaves the box empty. Trim
+    ''' drops the space NumberToFrenchWords leaves after a group ending in zero ("mille ").
+    ''' </summary>
+    Private Sub TextChiffre_TextChanged(sender As Object, e As EventArgs) Handles TextChiffre.TextChanged
+        Dim montant As Double = Math.Round(Val(Replace(TextChiffre.Text, ",", ".")), 2)
+        Dim unites As Long = CLng(Int(montant))
+        Dim centimes As Long = CLng((montant - unites) * 100)
+        Dim somme As String = ""
+        If unites > 0 Then
+            somme = Trim(NumberToFrenchWords(unites)) & " " & If(unites = 1, MONNAIESING, MONNAIEPLUR)
+        End If
+        If centimes > 0 Then
+            If somme <> "" Then somme &= " et "
+            somme &= Trim(NumberToFrenchWords(centimes)) & " " & If(centimes = 1, CENTIMESING, CENTIMEPLUR)
+        End If
+        TextBoxSommeChiffre.Text = somme
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        reglages.TabControl1.SelectTab(0) : reglages.ShowDialog()
+    End Sub
+#End Region
+
+#Region "Listes du dos de chèque et de l'enveloppe"
+
+    ''' <summary>
+    ''' Where Form1_Load finds each list: settings section, key prefix of its entries, number of
+    ''' slots it reads and key of its last text.
+    ''' </summary>
+    Private Function ReglageDeListe(ByVal liste As Object) As String()
+        If liste Is CBNumCompte Then Return {"dosc", "nc", "30", "ncLast"}
+        If liste Is CBNomTitulaire Then Return {"dosc", "nomc", "30", "nomcLast"}
+        If liste Is ComboBox1 Then Return {"PersoEnv", "exp1", "30", "e1Last"}
+        If liste Is ComboBox2 Then Return {"PersoEnv", "exp2", "30", "e2Last"}
+        If liste Is ComboBox2a Then Return {"PersoEnv", "exp3", "30", "e3Last"}
+        If liste Is ComboBox2b Then Return {"PersoEnv", "exp4", "30", "e4Last"}
+        If liste Is ComboDest1 Then Return {"PersoEnv", "dest1", "100", "d1Last"}
+        If liste Is ComboDest2 Then Return {"PersoEnv", "dest2", "100", "d2Last"}
+        If liste Is ComboDest3 Then Return {"PersoEnv", "dest3", "100", "d3Last"}
+        If liste Is ComboDest4 Then Return {"PersoEnv", "dest4", "100", "d4Last"}
+        Return {"PersoEnv", "dest5", "100", "d5Last"}
+    End Function
+
+    ''' <summary>
+    ''' Delete removes the selected entry from the list and from the settings, after the same
+    ''' question as ComboBox1_KeyDown.
+    ''' </summary>
+    Private Sub Liste_KeyDown(sender As Object, e As KeyEventArgs) Handles CBNumCompte.KeyDown, CBNomTitulaire.KeyDown, ComboBox2.KeyDown, ComboBox2a.KeyDown, ComboBox2b.KeyDown, ComboDest1.KeyDown, ComboDest2.KeyDown, ComboDest3.KeyDown, ComboDest4.KeyDown, ComboDest5.KeyDown
+        If e.KeyCode = Keys.Delete Then
+            Dim liste As ComboBox = CType(sender, ComboBox)
+            Dim chosedans As String = CType(liste.SelectedItem, String)
+            If chosedans <> vbNullString Then
+                If chosedans = liste.SelectedText Or liste.SelectionLength = 0 Then
+                    Dim resulti As DialogResult = MessageBox.Show("Voulez-vous supprimer de la liste la ligne : " & chosedans, NOMPROGRAMME, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
+                    If resulti = DialogResult.No Then Exit Sub
+                    supprimer_reg(chosedans, "AppNames", ReglageDeListe(liste)(0), ReglageDeListe(liste)(1))
+                    liste.Items.Remove(chosedans)
+                End If
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The text left in the list is kept as its last text; a new one also joins the list and the
+    ''' settings under the first free key of the slots Form1_Load reads. When all are taken it
+    ''' stays out of the list.
+    ''' </summary>
+    Private Sub Liste_LostFocus(sender As Object, e As EventArgs) Handles CBNumCompte.LostFocus, CBNomTitulaire.LostFocus, ComboBox1.LostFocus, ComboBox2.LostFocus, ComboBox2a.LostFocus, ComboBox2b.LostFocus, ComboDest1.LostFocus, ComboDest2.LostFocus, ComboDest3.LostFocus, ComboDest4.LostFocus, ComboDest5.LostFocus
+        Dim liste As ComboBox = CType(sender, ComboBox)
+        Dim reglage() As String = ReglageDeListe(liste)
+        SaveSetting("AppNames", reglage(0), reglage(3), liste.Text)
+        If liste.Text = "" Or liste.Items.Contains(liste.Text) Then Exit Sub
+        Dim i As Integer
+        For i = 1 To CInt(reglage(2))
+            If GetSetting("AppNames", reglage(0), reglage(1) & Str(i), "") = "" Then
+                SaveSetting("AppNames", reglage(0), reglage(1) & Str(i), liste.Text)
+                liste.Items.Add(liste.Text)
+                Exit For
+            End If
+        Next
+    End Sub
+#End Region
+
+#Region "Dos de chèque"
+
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        reglages.TabControl1.SelectTab(1) : reglages.ShowDialog()
+    End Sub
+
+    Private Sub CBNumCompte_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBNumCompte.SelectedIndexChanged, LBNumCompte.TextChanged
+        Lancer_Apercu_mini()
+    End Sub
+
+    Private Sub LBNumCompte_LostFocus(sender As Object, e As EventArgs) Handles LBNumCompte.LostFocus
+        SaveSetting("AppNames", "dosc", "lbnc", LBNumCompte.Text)
+    End Sub
+#End Region
+
+#Region "Enveloppe"
+
+    ''' <summary>
+    ''' ComboDest1's choice refreshes it through ComboDest1_SelectedIndexChanged.
+    ''' </summary>
+    Private Sub Enveloppe_Changed(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged, ComboBox1.TextChanged, ComboBox2.SelectedIndexChanged, ComboBox2.TextChanged, ComboBox2a.SelectedIndexChanged, ComboBox2a.TextChanged, ComboBox2b.SelectedIndexChanged, ComboBox2b.TextChanged, ComboDest1.TextChanged, ComboDest2.SelectedIndexChanged, ComboDest2.TextChanged, ComboDest3.SelectedIndexChanged, ComboDest3.TextChanged, ComboDest4.SelectedIndexChanged, ComboDest4.TextChanged, ComboDest5.SelectedIndexChanged, ComboDest5.TextChanged
+        Lancer_Apercu_enveloppe_mini()
+    End Sub
+
+    Private Sub CheckBox10_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox10.CheckedChanged
+        If CheckBox10.Checked = False Then
+            ComboBox2.Text = ""
+        End If
+    End Sub
+
+    Private Sub CheckBox11_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox11.CheckedChanged
+        If CheckBox11.Checked = False Then
+            ComboDest1.Text = ""
+        End If
+    End Sub
+
+    Private Sub CheckBox8_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox8.CheckedChanged
+        SaveSetting("AppNames", "PersoEnv", "cblog", If(CheckBox8.Checked, "1", "0"))
+    End Sub
+
+    Private Sub PictureBox5_Click(sender As Object, e As EventArgs) Handles PictureBox5.Click
+        Dim image5 As String = ChoisirImage()
+        If image5 = "" Then Exit Sub
+        Try
+            PictureBox5.Image = Image.FromFile(image5)
+            SaveSetting("AppNames", "PersoEnv", "piclogo", image5)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The items read "DL (220 x 110 mm)": the width follows the bracket, the height the " x ".
+    ''' </summary>
+    Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox3.SelectedIndexChanged
+        Dim format As String = CStr(ComboBox3.SelectedItem)
+        LARGEUR_ENVELOPPE = Val(Split(format, "(")(1))
+        HAUTEUR_ENVELOPPE = Val(Split(format, " x ")(1))
+        SaveSetting("AppNames", "PersoEnv", "for", CStr(ComboBox3.SelectedIndex))
+        Lancer_Apercu_enveloppe_mini()
+    End Sub
+#End Region
+
+#Region "Impression personnalisée"
+
+    ''' <summary>
+    ''' TextBox6 to TextBox15 are the fields c1 to c10 of section pers.
+    ''' </summary>
+    Private Sub TextBoxPers_LostFocus(sender As Object, e As EventArgs) Handles TextBox6.LostFocus, TextBox7.LostFocus, TextBox8.LostFocus, TextBox9.LostFocus, TextBox10.LostFocus, TextBox11.LostFocus, TextBox12.LostFocus, TextBox13.LostFocus, TextBox14.LostFocus, TextBox15.LostFocus
+        Dim champ As Integer = Array.IndexOf({TextBox6, TextBox7, TextBox8, TextBox9, TextBox10, TextBox11, TextBox12, TextBox13, TextBox14, TextBox15}, sender) + 1
+        SaveSetting("AppNames", "pers", "c" & champ, CType(sender, TextBox).Text)
+    End Sub
+
+    Private Sub CheckBox16_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox16.CheckedChanged
+        If CheckBox16.Checked = False Then
+            TextBox6.Text = ""
+        End If
+    End Sub
+
+    Private Sub CheckBox17_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox17.CheckedChanged
+        If CheckBox17.Checked = False Then
+            TextBox7.Text = ""
+        End If
+    End Sub
+
+    Private Sub CheckBox25_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox25.CheckedChanged
+        If CheckBox25.Checked = False Then
+            TextBox15.Text = ""
+        End If
+    End Sub
+
+    Private Sub CheckBox26_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox26.CheckedChanged
+        SaveSetting("AppNames", "pers", "log1", If(CheckBox26.Checked, "1", "0"))
+    End Sub
+
+    Private Sub CheckBox27_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox27.CheckedChanged
+        SaveSetting("AppNames", "pers", "log2", If(CheckBox27.Checked, "1", "0"))
+    End Sub
+
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+        Dim image6 As String = ChoisirImage()
+        If image6 = "" Then Exit Sub
+        Try
+            PictureBox6.Image = Image.FromFile(image6)
+            SaveSetting("AppNames", "pers", "piclogo1", image6)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
+        Dim image7 As String = ChoisirImage()
+        If image7 = "" Then Exit Sub
+        Try
+            PictureBox7.Image = Image.FromFile(image7)
+            SaveSetting("AppNames", "pers", "piclogo2", image7)
+        Catch ex As Exception
+        End Try
+    End Sub
+#End Region
+
+#Region "Fenêtre et menus"
+
+    ''' <summary>
+    ''' Keeps the last texts for the next start, except when an import is restarting the program
+    ''' (RESTAURE_EXIT): the settings it has just written stay as they are.
+    ''' </summary>
+    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If RESTAURE_EXIT = True Then Exit Sub
+        SaveSetting("AppNames", "nor", "Last", ComboOrdre.Text)
+        SaveSetting("AppNames", "nli", "Last", ComboLieu.Text)
+        SaveSetting("AppNames", "dosc", "ncLast", CBNumCompte.Text)
+        SaveSetting("AppNames", "dosc", "nomcLast", CBNomTitulaire.Text)
+        SaveSetting("AppNames", "PersoEnv", "e1Last", ComboBox1.Text)
+        SaveSetting("AppNames", "PersoEnv", "e2Last", ComboBox2.Text)
+        SaveSetting("AppNames", "PersoEnv", "e3Last", ComboBox2a.Text)
+        SaveSetting("AppNames", "PersoEnv", "e4Last", ComboBox2b.Text)
+        SaveSetting("AppNames", "PersoEnv", "d1Last", ComboDest1.Text)
+        SaveSetting("AppNames", "PersoEnv", "d2Last", ComboDest2.Text)
+        SaveSetting("AppNames", "PersoEnv", "d3Last", ComboDest3.Text)
+        SaveSetting("AppNames", "PersoEnv", "d4Last", ComboDest4.Text)
+        SaveSetting("AppNames", "PersoEnv", "d5Last", ComboDest5.Text)
+    End Sub
+
+    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
+        If TabControl1.SelectedTab Is TabPage2 Then Lancer_Apercu_mini()
+        If TabControl1.SelectedTab Is TabPage3 Then Lancer_Apercu_enveloppe_mini()
+    End Sub
+
+    Private Sub RéglageChèqueToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RéglageChèqueToolStripMenuItem.Click
+        reglages.TabControl1.SelectTab(0) : reglages.ShowDialog()
+    End Sub
+
+    Private Sub RèglagesDosDeChèquesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RèglagesDosDeChèquesToolStripMenuItem.Click
+        reglages.TabControl1.SelectTab(1) : reglages.ShowDialog()
+    End Sub
+
+    Private Sub RèglagesEnveloppesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RèglagesEnveloppesToolStripMenuItem.Click
+        reglages.TabControl1.SelectTab(2) : reglages.ShowDialog()
+    End Sub
+
+    Private Sub RéglagesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RéglagesToolStripMenuItem.Click
+        reglages.TabControl1.SelectTab(4) : reglages.ShowDialog()
+    End Sub
+
+    Private Sub ImpressionEnMasseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ImpressionEnMasseToolStripMenuItem.Click
+        PictureBox23_Click(sender, e)
+    End Sub
+
+    Private Sub ContacterLauteurToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ContacterLauteurToolStripMenuItem.Click
+        LancerPageWeb3("http://www.valtatro.example/contact")
+    End Sub
+
+    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
+        LancerPageWeb3("http://www.valtatro.example/")
+    End Sub
+#End Region
 End Class

@@ -1,0 +1,217 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>
+''' The main window's fields, lists, images, choices and menus, as a user fills them, and what
+''' the next start gives back.
+''' </summary>
+Public Class FenetrePrincipaleTests
+
+    <Fact>
+    Public Sub Montant_SeulsChiffresEtUneVirgule_EnLettres()
+        NouvelUtilisateur()
+        Dim f = Demarrer()
+        For Each c In "12a.5,0"
+            Dim touche As New KeyPressEventArgs(c)
+            Declencher(f.TextChiffre, "OnKeyPress", touche)
+            If Not touche.Handled Then f.TextChiffre.AppendText(touche.KeyChar)
+        Next
+        Assert.Equal("12,50", f.TextChiffre.Text)
+        Assert.Equal("douze euros et cinquante centimes", f.TextBoxSommeChiffre.Text)
+        f.TextChiffre.Text = "1250,50"
+        Assert.Equal("mille deux cent cinquante euros et cinquante centimes", f.TextBoxSommeChiffre.Text)
+        f.TextChiffre.Text = "1"
+        Assert.Equal("un euro", f.TextBoxSommeChiffre.Text)
+        f.TextChiffre.Text = "0"
+        Assert.Equal("", f.TextBoxSommeChiffre.Text)
+        FermerTout()
+    End Sub
+
+    ''' <summary>
+    ''' The rules stated in Decompose's comments. Trim: a group ending in zero leaves a space.
+    ''' </summary>
+    <Fact>
+    Public Sub NombreEnLettres_Regles()
+        NouvelUtilisateur()
+        Dim f = Demarrer()
+        Assert.Equal("deux cents", Trim(f.NumberToFrenchWords(200)))
+        Assert.Equal("deux cent un", Trim(f.NumberToFrenchWords(201)))
+        Assert.Equal("quatre-vingts", Trim(f.NumberToFrenchWords(80)))
+        Assert.DoesNotContain("vingts", f.NumberToFrenchWords(81))
+        Assert.Equal("vingt et un", Trim(f.NumberToFrenchWords(21)))
+        Assert.Equal("soixante et onze", Trim(f.NumberToFrenchWords(71)))
+        Assert.Equal("mille", Trim(f.NumberToFrenchWords(1000)))
+        FermerTout()
+    End Sub
+
+    <Fact>
+    Public Sub Listes_SaisieRevientAuDemarrageSuivant_SupprLaRetire()
+        NouvelUtilisateur()
+        Dim f = Demarrer()
+        Dim saisies = {"FR76 3000 1007", "Jean Dupont", "SARL Exemple", "M. Martin"}
+        Dim listes = Function(x As CHEQUE_EXPRESS.Form1) {x.CBNumCompte, x.CBNomTitulaire, x.ComboBox1, x.ComboDest1}
+        For i = 0 To 3
+            Saisir(f, listes(f)(i), saisies(i))
+            Saisir(f, listes(f)(i), saisies(i))
+            Assert.Equal(1, listes(f)(i).Items.Count)
+        Next
+        FermerTout()
+
+        f = Demarrer()
+        For i = 0 To 3
+            Dim liste = listes(f)(i)
+            Assert.Equal({saisies(i)}, liste.Items.Cast(Of String).ToArray())
+            Assert.Equal(saisies(i), liste.Text)
+            liste.SelectedIndex = 0
+            Repondre(Sub(d) d.DialogResult = DialogResult.Yes)
+            Declencher(liste, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+            Assert.Equal(0, liste.Items.Count)
+        Next
+        Assert.Equal("", GetSetting("AppNames", "dosc", "nc 1", ""))
+        Assert.Equal("", GetSetting("AppNames", "dosc", "nomc 1", ""))
+        Assert.Equal("", GetSetting("AppNames", "PersoEnv", "exp1 1", ""))
+        Assert.Equal("", GetSetting("AppNames", "PersoEnv", "dest1 1", ""))
+        FermerTout()
+    End Sub
+
+    ''' <summary>
+    ''' A new user fills each tab, loads a signature and the logos, picks the orientation and the
+    ''' envelope format, closes and starts again.
+    ''' </summary>
+    <Fact>
+    Public Sub Choix_ReviennentAuDemarrageSuivant()
+        NouvelUtilisateur()
+        Dim image = Path.Combine(Path.GetTempPath(), "signature-" & Guid.NewGuid().ToString() & ".png")
+        Using bmp As New Bitmap(40, 20)
+            bmp.Save(image, Imaging.ImageFormat.Png)
+        End Using
+        Dim f = Demarrer()
+        f.RadioButtonHoriz.Checked = True
+        f.ComboBox3.SelectedIndex = 2
+        Assert.Equal({229S, 162S}, {f.LARGEUR_ENVELOPPE, f.HAUTEUR_ENVELOPPE})
+        f.CheckBox1.Checked = True
+        f.CheckBox8.Checked = False
+        f.CheckBox26.Checked = False
+        f.CheckBox27.Checked = False
+        Saisir(f, f.LBNumCompte, "Compte n° :")
+        Saisir(f, f.TextBox6, "Champ un")
+        Saisir(f, f.TextBox15, "Champ dix")
+        f.ComboOrdre.Text = "Garage Durand"
+        f.ComboBox2b.Text = "75001 Paris"
+        ChoisirFichier(image) : f.Charger.PerformClick()
+        ChoisirFichier(image) : Declencher(f.PictureBox5, "OnClick", EventArgs.Empty)
+        ChoisirFichier(image) : f.Button12.PerformClick()
+        ChoisirFichier(image) : f.Button18.PerformClick()
+        FermerTout()
+
+        f = Demarrer()
+        Assert.True(f.RadioButtonHoriz.Checked)
+        Assert.Equal(0S, f.IMPRESSIONVERTICALE)
+        Assert.Equal(2, f.ComboBox3.SelectedIndex)
+        Assert.Equal({229S, 162S}, {f.LARGEUR_ENVELOPPE, f.HAUTEUR_ENVELOPPE})
+        Assert.Equal({True, False, False, False}, {f.CheckBox1.Checked, f.CheckBox8.Checked, f.CheckBox26.Checked, f.CheckBox27.Checked})
+        Assert.Equal({"Compte n° :", "Champ un", "Champ dix", "Garage Durand", "75001 Paris"}, {f.LBNumCompte.Text, f.TextBox6.Text, f.TextBox15.Text, f.ComboOrdre.Text, f.ComboBox2b.Text})
+        For Each p In {f.PictureBox1, f.PictureBox4, f.PictureBox5, f.PictureBox6, f.PictureBox7}
+            Assert.Equal(40, p.Image.Width)
+        Next
+        FermerTout()
+    End Sub
+
+    <Fact>
+    Public Sub FermetureApresImport_NeSauveRien()
+        NouvelUtilisateur()
+        Dim f = Demarrer()
+        f.ComboOrdre.Text = "Garage Durand"
+        f.ComboDest5.Text = "France"
+        f.RESTAURE_EXIT = True
+        FermerTout()
+        Assert.Equal("", GetSetting("AppNames", "nor", "Last", ""))
+        Assert.Equal("", GetSetting("AppNames", "PersoEnv", "d5Last", ""))
+    End Sub
+
+    <Fact>
+    Public Sub Menus_OuvrentCeQuIlsNomment()
+        NouvelUtilisateur()
+        Dim f = Demarrer()
+        Dim cas As New List(Of Tuple(Of Action, String))
+        cas.Add(Tuple.Create(Of Action, String)(AddressOf f.RéglageChèqueToolStripMenuItem.PerformClick, "reglages 0"))
+        cas.Add(Tuple.Create(Of Action, String)(AddressOf f.Button1.PerformClick, "reglages 0"))
+        cas.Add(Tuple.Create(Of Action, String)(AddressOf f.RèglagesDosDeChèquesToolStripMenuItem.PerformClick, "reglages 1"))
+        cas.Add(Tuple.Create(Of Action, String)(AddressOf f.Button7.PerformClick, "reglages 1"))
+        cas.Add(Tuple.Create(Of Action, String)(AddressOf f.RèglagesEnveloppesToolStripMenuItem.PerformClick, "reglages 2"))
+        cas.Add(Tuple.Create(Of Action, String)(AddressOf f.RéglagesToolStripMenuItem.PerformClick, "reglages 4"))
+        cas.Add(Tuple.Create(Of Action, String)(AddressOf f.ImpressionEnMasseToolStripMenuItem.PerformClick, "Impression_masse"))
+        For Each c In cas
+            Dim ouvert As String = ""
+            Repondre(Sub(d)
+                         ouvert = d.GetType().Name & If(TypeOf d Is CHEQUE_EXPRESS.reglages, " " & CType(d, CHEQUE_EXPRESS.reglages).TabControl1.SelectedIndex, "")
+                         d.Close()
+                     End Sub)
+            c.Item1.Invoke()
+            Assert.Equal(c.Item2, ouvert)
+        Next
+        FermerTout()
+    End Sub
+
+    <Fact>
+    Public Sub Enregistrer_SauveLOngletAffiche()
+        NouvelUtilisateur()
+        Dim f = Demarrer()
+        Dim dossier = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
+        Directory.CreateDirectory(dossier)
+        f.ComboBox1.Text = "SARL Exemple"
+        f.ComboDest1.Text = "M. Martin"
+        For Each onglet In {Tuple.Create(f.TabPage1, "cheque.chq", "2"), Tuple.Create(f.TabPage2, "dos.dos", "Numéro de compte :"),
+                            Tuple.Create(f.TabPage3, "enveloppe.env", "SARL Exemple"), Tuple.Create(f.TabPage4, "perso.per", "M. Martin")}
+            f.TabControl1.SelectedTab = onglet.Item1
+            ChoisirFichier(Path.Combine(dossier, onglet.Item2))
+            f.EnregistrerToolStripMenuItem.PerformClick()
+            Assert.Equal(onglet.Item3, File.ReadAllLines(Path.Combine(dossier, onglet.Item2))(0))
+        Next
+        FermerTout()
+    End Sub
+
+    ''' <summary>Raises a control's event through its own On… method, as a key or a click does.</summary>
+    Private Sub Declencher(controle As Control, methode As String, args As EventArgs)
+        controle.GetType().GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(controle, {args})
+    End Sub
+
+    ''' <summary>Types the text into the control on its tab, then leaves it (LostFocus).</summary>
+    Private Sub Saisir(f As CHEQUE_EXPRESS.Form1, controle As Control, texte As String)
+        Dim onglet = controle.Parent
+        While Not TypeOf onglet Is TabPage
+            onglet = onglet.Parent
+        End While
+        f.TabControl1.SelectedTab = CType(onglet, TabPage)
+        Application.DoEvents()
+        controle.Focus() : Application.DoEvents()
+        controle.Text = texte
+        f.TabControl1.Focus() : Application.DoEvents()
+    End Sub
+
+    ''' <summary>The next modal window (message box, dialog) gets this answer once it is open.</summary>
+    Private Sub Repondre(reponse As Action(Of Form))
+        Dim principal = Programme.Principal
+        Dim minuterie As New Timer With {.Interval = 200}
+        AddHandler minuterie.Tick, Sub()
+                                       Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x IsNot principal AndAlso x.Visible)
+                                       If d Is Nothing Then Exit Sub
+                                       minuterie.Stop()
+                                       reponse(d)
+                                   End Sub
+        minuterie.Start()
+    End Sub
+
+    ''' <summary>The next file dialog gets this file name and its Open/Save button.</summary>
+    Private Sub ChoisirFichier(chemin As String)
+        Repondre(Sub(d)
+                     Dim nom = Tous(d).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                     nom.Text = chemin
+                     CType(d.AcceptButton, Button).PerformClick()
+                 End Sub)
+    End Sub
+
+    Private Function Tous(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Tous(x)))
+    End Function
+End Class
