@@ -40,7 +40,7 @@ Partial Public Class Form1
             Decompose(nb)
             chaine = Replace(chaine, "  ", " ")
             chaine = Replace(chaine, "- ", "-")
-            chaine = LTrim(chaine)
+            chaine = Trim(chaine)
             Return chaine
         End If
     End Function
@@ -115,9 +115,11 @@ Partial Public Class Form1
                 chaine &= " " & chiffre(Convert.ToInt16(Nombre))
             End If
             chaine &= "-vingt"
-            ' Only exactly 80 becomes "quatre-vingts".
+            ' Only exactly 80 becomes "quatre-vingts"; 81 is "quatre-vingt-un".
             If Nombre > 1 And b = 0 Then
                 chaine &= "s"
+            Else
+                chaine &= "-"
             End If
             Decompose(b)
         ElseIf Nombre < 20 And Nombre > 9 Then
@@ -130,9 +132,11 @@ Partial Public Class Form1
             Else
                 chaine &= " " & dizaine(Convert.ToInt16(Nombre))
             End If
-            ' This adds "et" for 21, 31 … 61, as in "trente et un".
+            ' This adds "et" for 21, 31 … 61, as in "trente et un", and the hyphen of "trente-deux".
             If b = 1 Then
                 chaine &= " et"
+            ElseIf b > 1 Then
+                chaine &= "-"
             End If
             Decompose(b)
         ElseIf Nombre >= 70 Then
@@ -140,6 +144,8 @@ Partial Public Class Form1
             b = Nombre - 60
             If b = 1 Or b = 11 Then
                 chaine &= " et"
+            Else
+                chaine &= "-"
             End If
             Decompose(b)
         ElseIf Nombre < 10 Then

@@ -73,8 +73,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' The amount in words, units then cents, with the currency names of the settings: singular
     ''' for one, plural above. 1250,50 gives "mille deux cent cinquante euros et cinquante
-    ''' centimes"; no cents, no cents part; an empty or zero amount leaves the box empty. Trim
-    ''' drops the space NumberToFrenchWords leaves after a group ending in zero ("mille ").
+    ''' centimes"; no cents, no cents part; an empty or zero amount leaves the box empty.
     ''' </summary>
     Private Sub TextChiffre_TextChanged(sender As Object, e As EventArgs) Handles TextChiffre.TextChanged
         Dim montant As Double = Math.Round(Val(Replace(TextChiffre.Text, ",", ".")), 2)
@@ -82,11 +81,11 @@ Partial Public Class Form1
         Dim centimes As Long = CLng((montant - unites) * 100)
         Dim somme As String = ""
         If unites > 0 Then
-            somme = Trim(NumberToFrenchWords(unites)) & " " & If(unites = 1, MONNAIESING, MONNAIEPLUR)
+            somme = NumberToFrenchWords(unites) & " " & If(unites = 1, MONNAIESING, MONNAIEPLUR)
         End If
         If centimes > 0 Then
             If somme <> "" Then somme &= " et "
-            somme &= Trim(NumberToFrenchWords(centimes)) & " " & If(centimes = 1, CENTIMESING, CENTIMEPLUR)
+            somme &= NumberToFrenchWords(centimes) & " " & If(centimes = 1, CENTIMESING, CENTIMEPLUR)
         End If
         TextBoxSommeChiffre.Text = somme
     End Sub

@@ -28,19 +28,22 @@ Public Class FenetrePrincipaleTests
     End Sub
 
     ''' <summary>
-    ''' The rules stated in Decompose's comments. Trim: a group ending in zero leaves a space.
+    ''' The rules stated in Decompose's comments, and the hyphens of the compound numbers.
     ''' </summary>
     <Fact>
     Public Sub NombreEnLettres_Regles()
         NouvelUtilisateur()
         Dim f = Demarrer()
-        Assert.Equal("deux cents", Trim(f.NumberToFrenchWords(200)))
-        Assert.Equal("deux cent un", Trim(f.NumberToFrenchWords(201)))
-        Assert.Equal("quatre-vingts", Trim(f.NumberToFrenchWords(80)))
-        Assert.DoesNotContain("vingts", f.NumberToFrenchWords(81))
-        Assert.Equal("vingt et un", Trim(f.NumberToFrenchWords(21)))
-        Assert.Equal("soixante et onze", Trim(f.NumberToFrenchWords(71)))
-        Assert.Equal("mille", Trim(f.NumberToFrenchWords(1000)))
+        Assert.Equal("deux cents", f.NumberToFrenchWords(200))
+        Assert.Equal("deux cent un", f.NumberToFrenchWords(201))
+        Assert.Equal("quatre-vingts", f.NumberToFrenchWords(80))
+        Assert.Equal("quatre-vingt-un", f.NumberToFrenchWords(81))
+        Assert.Equal("vingt et un", f.NumberToFrenchWords(21))
+        Assert.Equal("trente-deux", f.NumberToFrenchWords(32))
+        Assert.Equal("soixante et onze", f.NumberToFrenchWords(71))
+        Assert.Equal("soixante-dix-sept", f.NumberToFrenchWords(77))
+        Assert.Equal("mille", f.NumberToFrenchWords(1000))
+        Assert.Equal("deux mille quatre-vingt-dix-neuf", f.NumberToFrenchWords(2099))
         FermerTout()
     End Sub
 
