@@ -95,86 +95,6 @@ Partial Public Class reglages
         NumericUpDown27.Value = CDec(GetSetting("AppNames", "gen", "decx", "0"))
         NumericUpDown28.Value = CDec(GetSetting("AppNames", "gen", "decy", "0"))
 
-        'dossier
-        Try
-            NumeroCompteGauche.Value = CDec(GetSetting("AppNames", "ReglDos", "ncg", "35"))
-            NumeroCompteHaut.Value = CDec(GetSetting("AppNames", "ReglDos", "nch", "20"))
-            TitulaireGauche.Value = CDec(GetSetting("AppNames", "ReglDos", "tg", "35"))
-            TitulaireHaut.Value = CDec(GetSetting("AppNames", "ReglDos", "th", "30"))
-            DateDosGauche.Value = CDec(GetSetting("AppNames", "ReglDos", "dag", "35"))
-            DateDosHaut.Value = CDec(GetSetting("AppNames", "ReglDos", "dah", "40"))
-            Comment1Gauche.Value = CDec(GetSetting("AppNames", "ReglDos", "c1g", "35"))
-            Comment1Haut.Value = CDec(GetSetting("AppNames", "ReglDos", "c1h", "50"))
-            Comment2Gauche.Value = CDec(GetSetting("AppNames", "ReglDos", "c2g", "35"))
-            Comment2Haut.Value = CDec(GetSetting("AppNames", "ReglDos", "c2h", "60"))
-            SignatureDosGauche.Value = CDec(GetSetting("AppNames", "ReglDos", "sig", "136"))
-            SignatureDosHaut.Value = CDec(GetSetting("AppNames", "ReglDos", "sih", "20"))
-
-            ' Only the exact text "1" selects RadioButton2. A missing key gives "" and selects
-            ' RadioButton1.
-            If GetSetting("AppNames", "ReglDos", "impVERT", "") = "1" Then
-                RadioButton2.Checked = True
-            Else
-                RadioButton1.Checked = True
-            End If
-        Catch ex As Exception
-            MessageBox.Show("Valeur incorrecte", Form1.NOMPROGRAMME)
-        End Try
-
-        'enveloppes
-        Try
-            Exp1g.Value = CDec(GetSetting("AppNames", "genenv", "eg1", "28"))
-            Exp1h.Value = CDec(GetSetting("AppNames", "genenv", "eh1", "10"))
-            ExpEsp.Value = CDec(GetSetting("AppNames", "genenv", "eesp", "5"))
-            Dest1g.Value = CDec(GetSetting("AppNames", "genenv", "dg1", "100"))
-            Dest1h.Value = CDec(GetSetting("AppNames", "genenv", "dh1", "50"))
-            DestEsp.Value = CDec(GetSetting("AppNames", "genenv", "desp", "9"))
-            Logog.Value = CDec(GetSetting("AppNames", "genenv", "log", "8"))
-            LogoHeight.Value = CDec(GetSetting("AppNames", "genenv", "loh", "8"))
-            logoEch.Value = CDec(GetSetting("AppNames", "genenv", "loech", "1"))
-
-            ' Envelope orientation comes from Form1's field rather than from a setting read here.
-            If Form1.IMPRESSION_ENVELOPPE_VERTICALE = "1" Then
-                EnvVert.Checked = True
-            Else
-                EnvHoriz.Checked = True
-            End If
-        Catch ex As Exception
-            MessageBox.Show("Valeur incorrecte", Form1.NOMPROGRAMME)
-        End Try
-
-        Try
-            NumericUpDown1.Value = CDec(GetSetting("AppNames", "RegPers", "c1x", "10"))
-            NumericUpDown2.Value = CDec(GetSetting("AppNames", "RegPers", "c1y", "15"))
-            NumericUpDown3.Value = CDec(GetSetting("AppNames", "RegPers", "c2x", "80"))
-            NumericUpDown4.Value = CDec(GetSetting("AppNames", "RegPers", "c2y", "15"))
-            NumericUpDown5.Value = CDec(GetSetting("AppNames", "RegPers", "c3x", "10"))
-            NumericUpDown6.Value = CDec(GetSetting("AppNames", "RegPers", "c3y", "30"))
-            NumericUpDown7.Value = CDec(GetSetting("AppNames", "RegPers", "c4x", "80"))
-            NumericUpDown8.Value = CDec(GetSetting("AppNames", "RegPers", "c4y", "30"))
-            NumericUpDown9.Value = CDec(GetSetting("AppNames", "RegPers", "c5x", "10"))
-            NumericUpDown10.Value = CDec(GetSetting("AppNames", "RegPers", "c5y", "45"))
-            NumericUpDown11.Value = CDec(GetSetting("AppNames", "RegPers", "c6x", "80"))
-            NumericUpDown12.Value = CDec(GetSetting("AppNames", "RegPers", "c6y", "45"))
-            NumericUpDown13.Value = CDec(GetSetting("AppNames", "RegPers", "c7x", "10"))
-            NumericUpDown14.Value = CDec(GetSetting("AppNames", "RegPers", "c7y", "60"))
-            NumericUpDown15.Value = CDec(GetSetting("AppNames", "RegPers", "c8x", "80"))
-            NumericUpDown16.Value = CDec(GetSetting("AppNames", "RegPers", "c8y", "60"))
-            NumericUpDown17.Value = CDec(GetSetting("AppNames", "RegPers", "c9x", "10"))
-            NumericUpDown18.Value = CDec(GetSetting("AppNames", "RegPers", "c9y", "75"))
-            NumericUpDown19.Value = CDec(GetSetting("AppNames", "RegPers", "c10x", "80"))
-            NumericUpDown20.Value = CDec(GetSetting("AppNames", "RegPers", "c10y", "75"))
-
-            NumericUpDown21.Value = CDec(GetSetting("AppNames", "RegPers", "loech1", "1"))
-            NumericUpDown22.Value = CDec(GetSetting("AppNames", "RegPers", "loh1", "6"))
-            NumericUpDown23.Value = CDec(GetSetting("AppNames", "RegPers", "log1", "125"))
-            NumericUpDown24.Value = CDec(GetSetting("AppNames", "RegPers", "loech2", "1"))
-            NumericUpDown25.Value = CDec(GetSetting("AppNames", "RegPers", "loh2", "75"))
-            NumericUpDown26.Value = CDec(GetSetting("AppNames", "RegPers", "log2", "125"))
-        Catch ex As Exception
-            MessageBox.Show("Valeur incorrecte", Form1.NOMPROGRAMME)
-        End Try
-
         'impression
         If cboPrinter.Items.Count = 0 Then
             For Each PrinterName As String In PrinterSettings.InstalledPrinters
@@ -216,6 +136,105 @@ Partial Public Class reglages
         Else
             CheckLaserImprPersos.Checked = False
         End If
+        LireReglagesDos()
+        LireReglagesEnveloppe()
+        LireReglagesPerso()
+    End Sub
+
+    ''' <summary>
+    ''' Back of the cheque tab: positions and orientation from section ReglDos, or their defaults.
+    ''' </summary>
+    Private Sub LireReglagesDos()
+        'dossier
+        Try
+            NumeroCompteGauche.Value = CDec(GetSetting("AppNames", "ReglDos", "ncg", "35"))
+            NumeroCompteHaut.Value = CDec(GetSetting("AppNames", "ReglDos", "nch", "20"))
+            TitulaireGauche.Value = CDec(GetSetting("AppNames", "ReglDos", "tg", "35"))
+            TitulaireHaut.Value = CDec(GetSetting("AppNames", "ReglDos", "th", "30"))
+            DateDosGauche.Value = CDec(GetSetting("AppNames", "ReglDos", "dag", "35"))
+            DateDosHaut.Value = CDec(GetSetting("AppNames", "ReglDos", "dah", "40"))
+            Comment1Gauche.Value = CDec(GetSetting("AppNames", "ReglDos", "c1g", "35"))
+            Comment1Haut.Value = CDec(GetSetting("AppNames", "ReglDos", "c1h", "50"))
+            Comment2Gauche.Value = CDec(GetSetting("AppNames", "ReglDos", "c2g", "35"))
+            Comment2Haut.Value = CDec(GetSetting("AppNames", "ReglDos", "c2h", "60"))
+            SignatureDosGauche.Value = CDec(GetSetting("AppNames", "ReglDos", "sig", "136"))
+            SignatureDosHaut.Value = CDec(GetSetting("AppNames", "ReglDos", "sih", "20"))
+
+            ' Only the exact text "1" selects RadioButton2. A missing key gives "" and selects
+            ' RadioButton1.
+            If GetSetting("AppNames", "ReglDos", "impVERT", "") = "1" Then
+                RadioButton2.Checked = True
+            Else
+                RadioButton1.Checked = True
+            End If
+        Catch ex As Exception
+            MessageBox.Show("Valeur incorrecte", Form1.NOMPROGRAMME)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Envelope tab: positions and logo from section genenv, or their defaults; the orientation
+    ''' comes from Form1.
+    ''' </summary>
+    Private Sub LireReglagesEnveloppe()
+        'enveloppes
+        Try
+            Exp1g.Value = CDec(GetSetting("AppNames", "genenv", "eg1", "28"))
+            Exp1h.Value = CDec(GetSetting("AppNames", "genenv", "eh1", "10"))
+            ExpEsp.Value = CDec(GetSetting("AppNames", "genenv", "eesp", "5"))
+            Dest1g.Value = CDec(GetSetting("AppNames", "genenv", "dg1", "100"))
+            Dest1h.Value = CDec(GetSetting("AppNames", "genenv", "dh1", "50"))
+            DestEsp.Value = CDec(GetSetting("AppNames", "genenv", "desp", "9"))
+            Logog.Value = CDec(GetSetting("AppNames", "genenv", "log", "8"))
+            LogoHeight.Value = CDec(GetSetting("AppNames", "genenv", "loh", "8"))
+            logoEch.Value = CDec(GetSetting("AppNames", "genenv", "loech", "1"))
+
+            ' Envelope orientation comes from Form1's field rather than from a setting read here.
+            If Form1.IMPRESSION_ENVELOPPE_VERTICALE = "1" Then
+                EnvVert.Checked = True
+            Else
+                EnvHoriz.Checked = True
+            End If
+        Catch ex As Exception
+            MessageBox.Show("Valeur incorrecte", Form1.NOMPROGRAMME)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Custom document tab: field and logo positions from section RegPers, or their defaults.
+    ''' </summary>
+    Private Sub LireReglagesPerso()
+        Try
+            NumericUpDown1.Value = CDec(GetSetting("AppNames", "RegPers", "c1x", "10"))
+            NumericUpDown2.Value = CDec(GetSetting("AppNames", "RegPers", "c1y", "15"))
+            NumericUpDown3.Value = CDec(GetSetting("AppNames", "RegPers", "c2x", "80"))
+            NumericUpDown4.Value = CDec(GetSetting("AppNames", "RegPers", "c2y", "15"))
+            NumericUpDown5.Value = CDec(GetSetting("AppNames", "RegPers", "c3x", "10"))
+            NumericUpDown6.Value = CDec(GetSetting("AppNames", "RegPers", "c3y", "30"))
+            NumericUpDown7.Value = CDec(GetSetting("AppNames", "RegPers", "c4x", "80"))
+            NumericUpDown8.Value = CDec(GetSetting("AppNames", "RegPers", "c4y", "30"))
+            NumericUpDown9.Value = CDec(GetSetting("AppNames", "RegPers", "c5x", "10"))
+            NumericUpDown10.Value = CDec(GetSetting("AppNames", "RegPers", "c5y", "45"))
+            NumericUpDown11.Value = CDec(GetSetting("AppNames", "RegPers", "c6x", "80"))
+            NumericUpDown12.Value = CDec(GetSetting("AppNames", "RegPers", "c6y", "45"))
+            NumericUpDown13.Value = CDec(GetSetting("AppNames", "RegPers", "c7x", "10"))
+            NumericUpDown14.Value = CDec(GetSetting("AppNames", "RegPers", "c7y", "60"))
+            NumericUpDown15.Value = CDec(GetSetting("AppNames", "RegPers", "c8x", "80"))
+            NumericUpDown16.Value = CDec(GetSetting("AppNames", "RegPers", "c8y", "60"))
+            NumericUpDown17.Value = CDec(GetSetting("AppNames", "RegPers", "c9x", "10"))
+            NumericUpDown18.Value = CDec(GetSetting("AppNames", "RegPers", "c9y", "75"))
+            NumericUpDown19.Value = CDec(GetSetting("AppNames", "RegPers", "c10x", "80"))
+            NumericUpDown20.Value = CDec(GetSetting("AppNames", "RegPers", "c10y", "75"))
+
+            NumericUpDown21.Value = CDec(GetSetting("AppNames", "RegPers", "loech1", "1"))
+            NumericUpDown22.Value = CDec(GetSetting("AppNames", "RegPers", "loh1", "6"))
+            NumericUpDown23.Value = CDec(GetSetting("AppNames", "RegPers", "log1", "125"))
+            NumericUpDown24.Value = CDec(GetSetting("AppNames", "RegPers", "loech2", "1"))
+            NumericUpDown25.Value = CDec(GetSetting("AppNames", "RegPers", "loh2", "75"))
+            NumericUpDown26.Value = CDec(GetSetting("AppNames", "RegPers", "log2", "125"))
+        Catch ex As Exception
+            MessageBox.Show("Valeur incorrecte", Form1.NOMPROGRAMME)
+        End Try
     End Sub
     '------------------------------------ DEFAUT ----------------------------------------
 
@@ -349,11 +368,18 @@ Partial Public Class reglages
         End Try
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        ' The font is saved when the window closes (reglages_FormClosed).
+        Dim dialogue As New FontDialog
+        dialogue.Font = Form1.FONTCHOISIE
+        If dialogue.ShowDialog() = DialogResult.OK Then
+            Form1.FONTCHOISIE = dialogue.Font
+            TextBox1.Font = dialogue.Font
+        End If
+        dialogue.Dispose()
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
 
     End Sub
 
@@ -409,7 +435,7 @@ Partial Public Class reglages
         Me.Close()
     End Sub
 
-    Private Sub NumeroCompteGauche_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NumeroCompteGauche_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumeroCompteGauche.ValueChanged
 
     End Sub
 
