@@ -101,10 +101,10 @@ Public Class FenetrePrincipaleTests
         Saisir(f, f.TextBox15, "Champ dix")
         f.ComboOrdre.Text = "Garage Durand"
         f.ComboBox2b.Text = "75001 Paris"
-        ChoisirFichier(image) : f.Charger.PerformClick()
+        ChoisirFichier(image) : Cliquer(f, f.Charger)
         ChoisirFichier(image) : Declencher(f.PictureBox5, "OnClick", EventArgs.Empty)
-        ChoisirFichier(image) : f.Button12.PerformClick()
-        ChoisirFichier(image) : f.Button18.PerformClick()
+        ChoisirFichier(image) : Cliquer(f, f.Button12)
+        ChoisirFichier(image) : Cliquer(f, f.Button18)
         FermerTout()
 
         f = Demarrer()
@@ -138,9 +138,9 @@ Public Class FenetrePrincipaleTests
         Dim f = Demarrer()
         Dim cas As New List(Of Tuple(Of Action, String))
         cas.Add(Tuple.Create(Of Action, String)(AddressOf f.RéglageChèqueToolStripMenuItem.PerformClick, "reglages 0"))
-        cas.Add(Tuple.Create(Of Action, String)(AddressOf f.Button1.PerformClick, "reglages 0"))
+        cas.Add(Tuple.Create(Of Action, String)(Sub() Cliquer(f, f.Button1), "reglages 0"))
         cas.Add(Tuple.Create(Of Action, String)(AddressOf f.RèglagesDosDeChèquesToolStripMenuItem.PerformClick, "reglages 1"))
-        cas.Add(Tuple.Create(Of Action, String)(AddressOf f.Button7.PerformClick, "reglages 1"))
+        cas.Add(Tuple.Create(Of Action, String)(Sub() Cliquer(f, f.Button7), "reglages 1"))
         cas.Add(Tuple.Create(Of Action, String)(AddressOf f.RèglagesEnveloppesToolStripMenuItem.PerformClick, "reglages 2"))
         cas.Add(Tuple.Create(Of Action, String)(AddressOf f.RéglagesToolStripMenuItem.PerformClick, "reglages 4"))
         cas.Add(Tuple.Create(Of Action, String)(AddressOf f.ImpressionEnMasseToolStripMenuItem.PerformClick, "Impression_masse"))
@@ -179,14 +179,24 @@ Public Class FenetrePrincipaleTests
         controle.GetType().GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(controle, {args})
     End Sub
 
-    ''' <summary>Types the text into the control on its tab, then leaves it (LostFocus).</summary>
-    Private Sub Saisir(f As CHEQUE_EXPRESS.Form1, controle As Control, texte As String)
+    ''' <summary>Shows the control's tab: on a hidden tab a control takes no focus and no click.</summary>
+    Private Sub Montrer(f As CHEQUE_EXPRESS.Form1, controle As Control)
         Dim onglet = controle.Parent
         While Not TypeOf onglet Is TabPage
             onglet = onglet.Parent
         End While
         f.TabControl1.SelectedTab = CType(onglet, TabPage)
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>Clicks the button on its tab, as the user does.</summary>
+    Private Sub Cliquer(f As CHEQUE_EXPRESS.Form1, bouton As Button)
+        Montrer(f, bouton) : bouton.PerformClick()
+    End Sub
+
+    ''' <summary>Types the text into the control on its tab, then leaves it (LostFocus).</summary>
+    Private Sub Saisir(f As CHEQUE_EXPRESS.Form1, controle As Control, texte As String)
+        Montrer(f, controle)
         controle.Focus() : Application.DoEvents()
         controle.Text = texte
         f.TabControl1.Focus() : Application.DoEvents()
