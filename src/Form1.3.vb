@@ -609,7 +609,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
         ' The landscape document is assigned first, then the preview is invalidated so it redraws
         ' from that document.

@@ -1,0 +1,152 @@
+Imports System.Drawing.Printing
+Imports CHEQUE_EXPRESS
+
+''' <summary>
+''' The cheque front and the envelope, printed on the CUPS-PDF printer and read back, or drawn
+''' through a preview controller.
+''' </summary>
+Public Class ImpressionTests
+
+    ''' <summary>A signature of 200 x 100 pixels, blue on white.</summary>
+    Private Shared Function Signature() As Bitmap
+        Dim bmp As New Bitmap(200, 100)
+        Using g = Graphics.FromImage(bmp)
+            g.Clear(Color.White)
+            g.FillRectangle(Brushes.Blue, 0, 0, 200, 100)
+        End Using
+        Return bmp
+    End Function
+
+    ''' <summary>The page that the document draws, through a preview controller.</summary>
+    Private Shared Function Page(document As PrintDocument) As Bitmap
+        Dim apercu As New PreviewPrintController
+        document.PrintController = apercu
+        document.Print()
+        Return New Bitmap(apercu.GetPreviewPageInfo()(0).Image)
+    End Function
+
+    ''' <summary>The box around the blue pixels of the page (empty when there are none).</summary>
+    Private Shared Function Bleu(page As Bitmap) As Rectangle
+        Dim boite = Rectangle.Empty
+        For x = 0 To page.Width - 1
+            For y = 0 To page.Height - 1
+                Dim c = page.GetPixel(x, y)
+                If c.B > 150 AndAlso c.R < 100 AndAlso c.G < 100 Then
+                    boite = If(boite.IsEmpty, New Rectangle(x, y, 1, 1), Rectangle.Union(boite, New Rectangle(x, y, 1, 1)))
+                End If
+            Next
+        Next
+        Return boite
+    End Function
+
+    <Fact>
+    Public Sub Cheque_ImprimeMontantOrdreLieuDate_EtRetientOrdreEtLieu()
+        NouvelUtilisateur()
+        Dim f = Demarrer()
+        f.ComboBanque.SelectedIndex = 2
+        f.TextChiffre.Text = "1250,50"
+        ' The words that the cheque tab shows for the amount.
+        f.TextBoxSommeChiffre.Text = "mille deux cent cinquante euros et cinquante centimes"
+        f.ComboOrdre.Text = "Jean Dupont"
+        f.ComboLieu.Text = "Lyon"
+
+        Dim texte = Imprimer(Sub() f.Button4.PerformClick()).Single()
+
+        Assert.Contains("mille deux cent cinquante euros et cinquante centimes", texte)
+        ' Payee on the left, amount in figures on the right, on the same height (DH 33, SCH 34 mm).
+        Assert.Matches("Jean Dupont +\*\*\*1250,50 €\*\*\*", texte)
+        Assert.Contains("Lyon", texte)
+        Assert.Contains(f.TextDate.Text, texte)
+        Assert.Equal("Jean Dupont", GetSetting("AppNames", "nor", Str(1), ""))
+        Assert.Equal("Lyon", GetSetting("AppNames", "nli", Str(1), ""))
+        Assert.Contains("Jean Dupont", f.ComboOrdre.Items.Cast(Of String))
+
+        ' Words longer than the first line (88 mm) go on to the second.
+        f.TextBoxSommeChiffre.Text = "neuf cent quatre-vingt-dix-neuf mille neuf cent quatre-vingt-dix-neuf euros et quatre-vingt-dix-neuf centimes"
+        Dim lignes = Imprimer(Sub() f.Button4.PerformClick()).Single().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim premiere = Array.FindIndex(lignes, Function(l) l.Contains("neuf cent quatre-vingt-dix-neuf mille"))
+        Assert.True(premiere >= 0)
+        Assert.DoesNotContain("centimes", lignes(premiere))
+        Assert.Contains("centimes", lignes(premiere + 1))
+        FermerTout()
+    End Sub
+
+    <Fact>
+    Public Sub Cheque_TourneQuandVertical_SignatureSeulementCochee_ApercuMiniSuitLeCheque()
+        NouvelUtilisateur()
+        Dim f = Demarrer()
+        f.PictureBox1.Image = Signature()
+        f.CheckBox1.Checked = True
+        f.Lancer_Apercu_mini()
+        Assert.Same(f.PrintDocumentDosdeChequePortrait, f.PrintPreviewControl1.Document)
+        f.ComboOrdre.Text = "Jean Dupont"
+        Assert.Same(f.PrintDocumentPaysage, f.PrintPreviewControl1.Document)
+
+        ' A new user prints vertically: the page and the signature are turned.
+        Dim vertical = Page(f.PrintDocumentPaysage)
+        Assert.True(vertical.Height > vertical.Width)
+        Dim boite = Bleu(vertical)
+        Assert.True(boite.Height > boite.Width)
+
+        f.IMPRESSIONVERTICALE = 0
+        f.ComboLieu.Text = "Lyon"
+        Dim horizontale = Page(f.PrintDocumentPaysage)
+        Assert.True(horizontale.Width > horizontale.Height)
+        boite = Bleu(horizontale)
+        Assert.True(boite.Width > boite.Height)
+
+        f.CheckBox1.Checked = False
+        Assert.True(Bleu(Page(f.PrintDocumentPaysage)).IsEmpty)
+        FermerTout()
+    End Sub
+
+    <Fact>
+    Public Sub Enveloppe_DeuxOrientations_LignesCocheesSeulement()
+        NouvelUtilisateur()
+        Dim f = Demarrer()
+        f.LARGEUR_ENVELOPPE = 220 : f.HAUTEUR_ENVELOPPE = 110
+        f.CheckBox8.Checked = False
+        f.ComboBox1.Text = "Paul Martin" : f.CheckBox9.Checked = True
+        f.ComboBox2.Text = "2 rue Neuve" : f.CheckBox10.Checked = False
+        f.ComboDest1.Text = "Marie Durand" : f.CheckBox11.Checked = True
+        f.ComboDest2.Text = "9 avenue Foch" : f.CheckBox12.Checked = True
+        f.ComboDest3.Text = "75016 Paris" : f.CheckBox13.Checked = False
+
+        For Each verticale As Short In {1, 0}
+            f.IMPRESSION_ENVELOPPE_VERTICALE = verticale
+            f.Lancer_Apercu_enveloppe_mini()
+            Assert.Same(If(verticale = 1, f.PrintEnveloppePortrait, f.PrintEnveloppePaysage), f.PrintPreviewControl2.Document)
+            Dim texte = Imprimer(Sub() f.Button15.PerformClick()).Single()
+            Assert.Contains("Paul Martin", texte)
+            Assert.Contains("Marie Durand", texte)
+            Assert.Contains("9 avenue Foch", texte)
+            Assert.DoesNotContain("2 rue Neuve", texte)
+            Assert.DoesNotContain("75016 Paris", texte)
+        Next
+        FermerTout()
+    End Sub
+
+    <Fact>
+    Public Sub Cheque_EssaiTermine_RefuseEtOuvreCommanderPro()
+        NouvelUtilisateur()
+        Dim f = Demarrer()
+        f.ComboOrdre.Text = "Jean Dupont"
+        f.STATUTLICENCE = 2
+        Dim ouverte = False
+        Dim minuterie As New Timer With {.Interval = 300}
+        AddHandler minuterie.Tick, Sub()
+                                       For Each fenetre In Application.OpenForms.OfType(Of CommanderPro).ToList()
+                                           ouverte = True
+                                           fenetre.Close()
+                                       Next
+                                   End Sub
+        minuterie.Start()
+        Dim imprime = f.Imprimer_Cheque()
+        minuterie.Stop()
+
+        Assert.False(imprime)
+        Assert.True(ouverte)
+        Assert.Equal("", GetSetting("AppNames", "nor", Str(1), ""))
+        FermerTout()
+    End Sub
+End Class
