@@ -18,13 +18,12 @@ Partial Public Class Form1
         ' value gives portrait.
         If GetSetting("AppNames", "ReglDos", "impVERT", "") = "0" Then 'Si on choisit paysage
             With PrintDocumentDosDeChequePaysage
-                PrintDocumentDosDeChequePaysage.PrinterSettings.PrinterName = IMPRIMANTE
+                Preparer_Impression(PrintDocumentDosDeChequePaysage, CBNbCopies.Value)
                 ' A PaperSize made with the parameterless constructor is, besides a Custom one,
                 ' the only kind whose Height and Width may be set afterwards. That is why it is
                 ' assigned before the size lines below. Orientation comes only from swapping
                 ' height and width, and Landscape is never set.
                 PrintDocumentDosDeChequePaysage.DefaultPageSettings.PaperSize = New Printing.PaperSize
-                PrintDocumentDosDeChequePaysage.DefaultPageSettings.PrinterResolution = New PrinterResolution
                 PrintPreviewDialog1.Document = PrintDocumentDosDeChequePaysage
                 PrintDocumentDosDeChequePaysage.DefaultPageSettings.PaperSize.Height = 318
                 PrintDocumentDosDeChequePaysage.DefaultPageSettings.PaperSize.Width = 696
@@ -35,20 +34,13 @@ Partial Public Class Form1
 
                 PrintPreviewDialog1.Height = Me.Height
                 PrintPreviewDialog1.Width = Me.Width
-                ' Convert.ToInt16 throws OverflowException when the copy count is outside the
-                ' Int16 range.
-                PrintDocumentDosDeChequePaysage.DefaultPageSettings.PrinterSettings.Copies = Convert.ToInt16(CBNbCopies.Value)
-                ' QUALITE_IMPRESSION must map to a defined PrinterResolutionKind value. It is
-                ' applied to the fresh PrinterResolution assigned above.
-                PrintDocumentDosDeChequePaysage.DefaultPageSettings.PrinterResolution.Kind = CType(QUALITE_IMPRESSION, PrinterResolutionKind)
                 PrintPreviewDialog1.ShowDialog()
             End With
         Else     'Si on choisit portrait
 
             With PrintDocumentDosdeChequePortrait
-                PrintDocumentDosdeChequePortrait.PrinterSettings.PrinterName = IMPRIMANTE
+                Preparer_Impression(PrintDocumentDosdeChequePortrait, CBNbCopies.Value)
                 PrintDocumentDosdeChequePortrait.DefaultPageSettings.PaperSize = New Printing.PaperSize
-                PrintDocumentDosdeChequePortrait.DefaultPageSettings.PrinterResolution = New PrinterResolution
                 PrintPreviewDialog1.Document = PrintDocumentDosdeChequePortrait
                 PrintDocumentDosdeChequePortrait.DefaultPageSettings.PaperSize.Height = 696
                 PrintDocumentDosdeChequePortrait.DefaultPageSettings.PaperSize.Width = 318
@@ -60,8 +52,6 @@ Partial Public Class Form1
                 ' tall portrait page.
                 PrintPreviewDialog1.Height = Me.Width + 15
                 PrintPreviewDialog1.Width = Me.Height
-                PrintDocumentDosdeChequePortrait.DefaultPageSettings.PrinterSettings.Copies = Convert.ToInt16(CBNbCopies.Value)
-                PrintDocumentDosdeChequePortrait.DefaultPageSettings.PrinterResolution.Kind = CType(QUALITE_IMPRESSION, PrinterResolutionKind)
                 PrintPreviewDialog1.ShowDialog()
             End With
         End If
@@ -83,10 +73,7 @@ Partial Public Class Form1
         If GetSetting("AppNames", "ReglDos", "impVERT", "") = "0" Then 'Si on choisit paysage
             With PrintDocumentDosDeChequePaysage
 
-                PrintDocumentDosDeChequePaysage.PrinterSettings.PrinterName = IMPRIMANTE
-                PrintDocumentDosDeChequePaysage.DefaultPageSettings.PrinterSettings.Copies = Convert.ToInt16(CBNbCopies.Value)
-                PrintDocumentDosDeChequePaysage.DefaultPageSettings.PrinterResolution = New PrinterResolution
-                PrintDocumentDosDeChequePaysage.DefaultPageSettings.PrinterResolution.Kind = CType(QUALITE_IMPRESSION, PrinterResolutionKind)
+                Preparer_Impression(PrintDocumentDosDeChequePaysage, CBNbCopies.Value)
                 ' As in the preview, the new PaperSize must be assigned before its size is set.
                 ' These print sizes of 689 x 314 differ from the 696 x 318 hundredths of an inch
                 ' used for the preview.
@@ -99,10 +86,7 @@ Partial Public Class Form1
             End With
         Else     'Si on choisit portrait
             With PrintDocumentDosdeChequePortrait
-                PrintDocumentDosdeChequePortrait.PrinterSettings.PrinterName = IMPRIMANTE
-                PrintDocumentDosdeChequePortrait.DefaultPageSettings.PrinterSettings.Copies = Convert.ToInt16(CBNbCopies.Value)
-                PrintDocumentDosdeChequePortrait.DefaultPageSettings.PrinterResolution = New PrinterResolution
-                PrintDocumentDosdeChequePortrait.DefaultPageSettings.PrinterResolution.Kind = CType(QUALITE_IMPRESSION, PrinterResolutionKind)
+                Preparer_Impression(PrintDocumentDosdeChequePortrait, CBNbCopies.Value)
 
                 PrintDocumentDosdeChequePortrait.DefaultPageSettings.PaperSize = New Printing.PaperSize
                 PrintDocumentDosdeChequePortrait.DefaultPageSettings.PaperSize.Height = 689
@@ -266,9 +250,8 @@ Partial Public Class Form1
         GraphicsObj.ReleaseHdc(deviceContext)
 
         Dim hauteur_du_texte As Single
-        Dim stringFormat As New StringFormat()
-        ' Vertical text runs top to bottom, matching the quarter turn applied to the coordinates.
-        stringFormat.FormatFlags = StringFormatFlags.DirectionVertical
+        ' Vertical text runs top to bottom, matching the quarter turn applied to the coordinates
+        ' (Dessiner turns it: libgdiplus draws no StringFormatFlags.DirectionVertical text).
 
         hauteur_du_texte = 12.598425
         Dim h_totale As Single = 80
@@ -285,7 +268,7 @@ Partial Public Class Form1
             Dim y_trans As Single = h_totale - (y + DECY + DECY_Laser)
             ' Only DECX is added here; DECX_Laser takes no part in portrait.
             Dim x_trans As Single = x + DECX
-            e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute, stringFormat)
+            Dessiner(e.Graphics, New PointF(CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute), True, Sub() e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, 0, 0))
 
             x = x + 42
             y = y
@@ -293,7 +276,7 @@ Partial Public Class Form1
             texte = CBNumCompte.Text
             y_trans = h_totale - (y + DECY + DECY_Laser)
             x_trans = x + DECX
-            e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute, stringFormat)
+            Dessiner(e.Graphics, New PointF(CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute), True, Sub() e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, 0, 0))
 
         End If
 
@@ -304,13 +287,13 @@ Partial Public Class Form1
             Dim texte As String = LBNomTitulaire.Text
             Dim y_trans As Single = h_totale - (y + DECY + DECY_Laser)
             Dim x_trans As Single = x + DECX
-            e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute, stringFormat)
+            Dessiner(e.Graphics, New PointF(CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute), True, Sub() e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, 0, 0))
             x = x + 42
             y = y
             texte = CBNomTitulaire.Text
             y_trans = h_totale - (y + DECY + DECY_Laser)
             x_trans = x + DECX
-            e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute, stringFormat)
+            Dessiner(e.Graphics, New PointF(CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute), True, Sub() e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, 0, 0))
         End If
 
         If CheckBox4.Checked = True Then
@@ -320,13 +303,13 @@ Partial Public Class Form1
             Dim texte As String = LBDate.Text
             Dim y_trans As Single = h_totale - (y + DECY + DECY_Laser)
             Dim x_trans As Single = x + DECX
-            e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute, stringFormat)
+            Dessiner(e.Graphics, New PointF(CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute), True, Sub() e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, 0, 0))
             x = x + 42
             y = y
             texte = TBDate.Text
             y_trans = h_totale - (y + DECY + DECY_Laser)
             x_trans = x + DECX
-            e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute, stringFormat)
+            Dessiner(e.Graphics, New PointF(CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute), True, Sub() e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, 0, 0))
         End If
 
 
@@ -337,13 +320,13 @@ Partial Public Class Form1
             Dim texte As String = LBCommentaire1.Text
             Dim y_trans As Single = h_totale - (y + DECY + DECY_Laser)
             Dim x_trans As Single = x + DECX
-            e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute, stringFormat)
+            Dessiner(e.Graphics, New PointF(CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute), True, Sub() e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, 0, 0))
             x = x + 42
             y = y
             texte = TBComment1.Text
             y_trans = h_totale - (y + DECY + DECY_Laser)
             x_trans = x + DECX
-            e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute, stringFormat)
+            Dessiner(e.Graphics, New PointF(CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute), True, Sub() e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, 0, 0))
         End If
         If CheckBox6.Checked = True Then
             Dim x, y As Single
@@ -352,13 +335,13 @@ Partial Public Class Form1
             Dim texte As String = LBCommentaire2.Text
             Dim y_trans As Single = h_totale - (y + DECY + DECY_Laser)
             Dim x_trans As Single = x + DECX
-            e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute, stringFormat)
+            Dessiner(e.Graphics, New PointF(CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute), True, Sub() e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, 0, 0))
             x = x + 42
             y = y
             texte = TBComment2.Text
             y_trans = h_totale - (y + DECY + DECY_Laser)
             x_trans = x + DECX
-            e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute, stringFormat)
+            Dessiner(e.Graphics, New PointF(CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute), True, Sub() e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, 0, 0))
         End If
 
         If CheckBox7.Checked = True Then

@@ -249,12 +249,7 @@ Partial Public Class Form1
         End If
         If secondniveau(14) = False Then Exit Sub
 
-        PrintPersonnalise.PrinterSettings.PrinterName = IMPRIMANTE
-        PrintPersonnalise.DefaultPageSettings.PrinterSettings.Copies = CBNbCopies3.Value
-        ' A fresh PrinterResolution is needed because Kind is set from the stored integer
-        ' QUALITE_IMPRESSION.
-        PrintPersonnalise.DefaultPageSettings.PrinterResolution = New System.Drawing.Printing.PrinterResolution
-        PrintPersonnalise.DefaultPageSettings.PrinterResolution.Kind = QUALITE_IMPRESSION
+        Preparer_Impression(PrintPersonnalise, CBNbCopies3.Value)
         ' A new PaperSize is Custom. Height and Width can only be assigned on a Custom size, so
         ' this must come before the two assignments below.
         PrintPersonnalise.DefaultPageSettings.PaperSize = New Printing.PaperSize()
@@ -288,7 +283,7 @@ Partial Public Class Form1
         End If
         If secondniveau(14) = False Then Exit Sub
 
-        PrintPersonnalise.PrinterSettings.PrinterName = IMPRIMANTE
+        Preparer_Impression(PrintPersonnalise, CBNbCopies3.Value)
         ' Must be a new Custom size before Height and Width are assigned below.
         PrintPersonnalise.DefaultPageSettings.PaperSize = New Printing.PaperSize()
         PrintPreviewDialog1.Document = PrintPersonnalise
@@ -306,9 +301,6 @@ Partial Public Class Form1
         PrintPreviewDialog1.Height = hauteur * 5.6
         PrintPreviewDialog1.Width = largeur * 5
         PrintPreviewDialog1.PrintPreviewControl.Zoom = 1.0
-        PrintPersonnalise.DefaultPageSettings.PrinterSettings.Copies = CBNbCopies3.Value
-        PrintPersonnalise.DefaultPageSettings.PrinterResolution = New System.Drawing.Printing.PrinterResolution
-        PrintPersonnalise.DefaultPageSettings.PrinterResolution.Kind = QUALITE_IMPRESSION
         PrintPreviewDialog1.ShowDialog()
     End Sub
     Private Sub Button21_Click(sender As System.Object, e As System.EventArgs) Handles Button21.Click

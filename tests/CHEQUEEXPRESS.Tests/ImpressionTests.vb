@@ -104,6 +104,7 @@ Public Class ImpressionTests
     Public Sub Enveloppe_DeuxOrientations_LignesCocheesSeulement()
         NouvelUtilisateur()
         Dim f = Demarrer()
+        f.TabControl1.SelectedTab = f.TabPage3
         f.LARGEUR_ENVELOPPE = 220 : f.HAUTEUR_ENVELOPPE = 110
         f.CheckBox8.Checked = False
         f.ComboBox1.Text = "Paul Martin" : f.CheckBox9.Checked = True
