@@ -2,8 +2,8 @@ Imports System.Drawing.Printing
 Imports CHEQUE_EXPRESS
 
 ''' <summary>
-''' The cheque front and the envelope, printed on the CUPS-PDF printer and read back, or drawn
-''' through a preview controller.
+''' The cheque front, its back, the envelope and the custom document, printed on the CUPS-PDF
+''' printer and read back, or drawn through a preview controller.
 ''' </summary>
 Public Class ImpressionTests
 
@@ -124,6 +124,29 @@ Public Class ImpressionTests
             Assert.DoesNotContain("2 rue Neuve", texte)
             Assert.DoesNotContain("75016 Paris", texte)
         Next
+        FermerTout()
+    End Sub
+
+    ''' <summary>
+    ''' The back (its default, turned page) and the custom document print the ticked fields only.
+    ''' </summary>
+    <Fact>
+    Public Sub DosEtPersonnalise_ChampsCochesSeulement()
+        NouvelUtilisateur()
+        Dim f = Demarrer()
+        f.TabControl1.SelectedTab = f.TabPage2
+        f.CBNumCompte.Text = "FR7612345" : f.CheckBox2.Checked = True
+        f.CBNomTitulaire.Text = "Paul Martin" : f.CheckBox3.Checked = False
+        Dim dos = Imprimer(Sub() f.Button10.PerformClick()).Single()
+        Assert.Contains("FR7612345", dos)
+        Assert.DoesNotContain("Paul Martin", dos)
+
+        f.TabControl1.SelectedTab = f.TabPage4
+        f.TextBox6.Text = "Facture 42" : f.CheckBox16.Checked = True
+        f.TextBox8.Text = "Total 99" : f.CheckBox18.Checked = False
+        Dim perso = Imprimer(Sub() f.Button22.PerformClick()).Single()
+        Assert.Contains("Facture 42", perso)
+        Assert.DoesNotContain("Total 99", perso)
         FermerTout()
     End Sub
 
