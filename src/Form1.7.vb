@@ -35,4 +35,20 @@ Partial Public Class Form1
         End If
         Return valide
     End Function
+
+    Private Sub Form1_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        If STATUTLICENCE = 2 Then
+            CommanderPro.ShowDialog()
+        End If
+    End Sub
+
+    Private Sub DévérToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DévérToolStripMenuItem.Click
+        ' UnlockForm sets LANCEUNIQUE back to 0.
+        LANCEUNIQUE = 1
+        UnlockForm.ShowDialog()
+    End Sub
+
+    Private Sub VersionComplèteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VersionComplèteToolStripMenuItem.Click, CommanderToolStripMenuItem.Click, PictureBox20.Click
+        CommanderPro.ShowDialog()
+    End Sub
 End Class
