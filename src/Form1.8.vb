@@ -21,6 +21,20 @@ Partial Public Class Form1
     ''' <summary>
     ''' Shows OpenFileDialog1 for an image and returns the file chosen, or "" when cancelled.
     ''' </summary>
+    ''' <summary>
+    ''' A logo chosen by the user shows in its picture box and is kept under section/cle, as
+    ''' Form1_Load reads it. A file that is no image leaves the box as it was.
+    ''' </summary>
+    Private Sub ChargerLogo(ByVal boite As PictureBox, ByVal section As String, ByVal cle As String)
+        Dim chemin As String = ChoisirImage()
+        If chemin = "" Then Exit Sub
+        Try
+            boite.Image = Image.FromFile(chemin)
+            SaveSetting("AppNames", section, cle, chemin)
+        Catch ex As Exception
+        End Try
+    End Sub
+
     Private Function ChoisirImage() As String
         OpenFileDialog1.FileName = ""
         OpenFileDialog1.Filter = "Images|*.bmp;*.jpg;*.jpeg;*.gif;*.png|Tous les fichiers|*.*"
@@ -196,13 +210,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PictureBox5_Click(sender As Object, e As EventArgs) Handles PictureBox5.Click
-        Dim image5 As String = ChoisirImage()
-        If image5 = "" Then Exit Sub
-        Try
-            PictureBox5.Image = Image.FromFile(image5)
-            SaveSetting("AppNames", "PersoEnv", "piclogo", image5)
-        Catch ex As Exception
-        End Try
+        ChargerLogo(PictureBox5, "PersoEnv", "piclogo")
     End Sub
 
     ''' <summary>
@@ -254,23 +262,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
-        Dim image6 As String = ChoisirImage()
-        If image6 = "" Then Exit Sub
-        Try
-            PictureBox6.Image = Image.FromFile(image6)
-            SaveSetting("AppNames", "pers", "piclogo1", image6)
-        Catch ex As Exception
-        End Try
+        ChargerLogo(PictureBox6, "pers", "piclogo1")
     End Sub
 
     Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
-        Dim image7 As String = ChoisirImage()
-        If image7 = "" Then Exit Sub
-        Try
-            PictureBox7.Image = Image.FromFile(image7)
-            SaveSetting("AppNames", "pers", "piclogo2", image7)
-        Catch ex As Exception
-        End Try
+        ChargerLogo(PictureBox7, "pers", "piclogo2")
     End Sub
 #End Region
 
