@@ -15,11 +15,9 @@ Public Module Imprimante
 
     ''' <summary>
     ''' Runs the action, waits until the expected number of new PDFs has landed (at most 60 s),
-    ''' and returns the text of each one (pdftotext -layout), oldest first. CUPS-PDF names each
-    ''' file after the job's title, the PrintDocument's DocumentName: with titre, only the files
-    ''' whose name starts with it count.
+    ''' and returns the text of each one (pdftotext -layout), oldest first.
     ''' </summary>
-    Public Function Imprimer(action As Action, Optional attendus As Integer = 1, Optional titre As String = "") As List(Of String)
+    Public Function Imprimer(action As Action, Optional attendus As Integer = 1) As List(Of String)
         Dim dossier = DossierPdf()
         Dim avant As New HashSet(Of String)(If(Directory.Exists(dossier), Directory.GetFiles(dossier, "*.pdf"), {}))
         action()
@@ -29,7 +27,7 @@ Public Module Imprimante
             Threading.Thread.Sleep(500)
             Application.DoEvents()
             If Directory.Exists(dossier) Then
-                nouveaux = Directory.GetFiles(dossier, "*.pdf").Where(Function(p) Not avant.Contains(p) AndAlso Path.GetFileName(p).StartsWith(titre)).OrderBy(Function(p) File.GetLastWriteTime(p)).ToList()
+                nouveaux = Directory.GetFiles(dossier, "*.pdf").Where(Function(p) Not avant.Contains(p)).OrderBy(Function(p) File.GetLastWriteTime(p)).ToList()
             End If
         Loop Until nouveaux.Count >= attendus OrElse DateTime.Now > limite
         Threading.Thread.Sleep(1000)
