@@ -157,13 +157,20 @@ Partial Public Class Form1
         Dim liste As ComboBox = CType(sender, ComboBox)
         Dim reglage() As String = ReglageDeListe(liste)
         SaveSetting("AppNames", reglage(0), reglage(3), liste.Text)
+        Ajouter_Liste(liste, reglage(0), reglage(1), CInt(reglage(2)))
+    End Sub
+
+    ''' <summary>
+    ''' A new text of the list joins its items and the settings under the first free key of the
+    ''' section (prefixe & Str(i), 1 to nombre: the slots Form1_Load reads).
+    ''' </summary>
+    Private Sub Ajouter_Liste(ByVal liste As ComboBox, ByVal section As String, ByVal prefixe As String, ByVal nombre As Integer)
         If liste.Text = "" Or liste.Items.Contains(liste.Text) Then Exit Sub
-        Dim i As Integer
-        For i = 1 To CInt(reglage(2))
-            If GetSetting("AppNames", reglage(0), reglage(1) & Str(i), "") = "" Then
-                SaveSetting("AppNames", reglage(0), reglage(1) & Str(i), liste.Text)
+        For i As Integer = 1 To nombre
+            If GetSetting("AppNames", section, prefixe & Str(i), "") = "" Then
+                SaveSetting("AppNames", section, prefixe & Str(i), liste.Text)
                 liste.Items.Add(liste.Text)
-                Exit For
+                Exit Sub
             End If
         Next
     End Sub

@@ -22,8 +22,8 @@ Partial Public Class Form1
         PrintDocumentPaysage.Print()
 
         EnregistrerHistoriqueCheque(TextChiffre.Text, ComboOrdre.Text, ComboBanque.Text)
-        Ajouter_Liste_Cheque(ComboOrdre, "nor", 100)
-        Ajouter_Liste_Cheque(ComboLieu, "nli", 30)
+        Ajouter_Liste(ComboOrdre, "nor", "", 100)
+        Ajouter_Liste(ComboLieu, "nli", "", 30)
         Return True
     End Function
 
@@ -96,21 +96,6 @@ Partial Public Class Form1
             PrintDocumentPaysage.DefaultPageSettings.PaperSize.Width = longueur
             PrintDocumentPaysage.DefaultPageSettings.PaperSize.Height = hauteur
         End If
-    End Sub
-
-    ''' <summary>
-    ''' A new text of the list joins its items and the settings under the first free key of the
-    ''' section (Str(i), 1 to nombre: the slots Form1_Load reads).
-    ''' </summary>
-    Private Sub Ajouter_Liste_Cheque(ByVal liste As ComboBox, ByVal section As String, ByVal nombre As Integer)
-        If liste.Text = "" Or liste.Items.Contains(liste.Text) Then Exit Sub
-        For i As Integer = 1 To nombre
-            If GetSetting("AppNames", section, Str(i), "") = "" Then
-                SaveSetting("AppNames", section, Str(i), liste.Text)
-                liste.Items.Add(liste.Text)
-                Exit Sub
-            End If
-        Next
     End Sub
 
     ''' <summary>
