@@ -201,30 +201,4 @@ Public Class FenetrePrincipaleTests
         controle.Text = texte
         f.TabControl1.Focus() : Application.DoEvents()
     End Sub
-
-    ''' <summary>The next modal window (message box, dialog) gets this answer once it is open.</summary>
-    Private Sub Repondre(reponse As Action(Of Form))
-        Dim principal = Programme.Principal
-        Dim minuterie As New Timer With {.Interval = 200}
-        AddHandler minuterie.Tick, Sub()
-                                       Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x IsNot principal AndAlso x.Visible)
-                                       If d Is Nothing Then Exit Sub
-                                       minuterie.Stop()
-                                       reponse(d)
-                                   End Sub
-        minuterie.Start()
-    End Sub
-
-    ''' <summary>The next file dialog gets this file name and its Open/Save button.</summary>
-    Private Sub ChoisirFichier(chemin As String)
-        Repondre(Sub(d)
-                     Dim nom = Tous(d).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                     nom.Text = chemin
-                     CType(d.AcceptButton, Button).PerformClick()
-                 End Sub)
-    End Sub
-
-    Private Function Tous(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Tous(x)))
-    End Function
 End Class

@@ -58,4 +58,32 @@ Public Module Programme
         Next
         Application.DoEvents()
     End Sub
+
+    ''' <summary>
+    ''' The next window that opens (message box, dialog) gets this answer once it is open.
+    ''' </summary>
+    Public Sub Repondre(reponse As Action(Of Form))
+        Dim ouvertes = Application.OpenForms.Cast(Of Form).ToList()
+        Dim minuterie As New Timer With {.Interval = 200}
+        AddHandler minuterie.Tick, Sub()
+                                       Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) Not ouvertes.Contains(x) AndAlso x.Visible)
+                                       If d Is Nothing Then Exit Sub
+                                       minuterie.Stop()
+                                       reponse(d)
+                                   End Sub
+        minuterie.Start()
+    End Sub
+
+    ''' <summary>The next file dialog gets this file name and its Open/Save button.</summary>
+    Public Sub ChoisirFichier(chemin As String)
+        Repondre(Sub(d)
+                     Dim nom = Tous(d).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                     nom.Text = chemin
+                     CType(d.AcceptButton, Button).PerformClick()
+                 End Sub)
+    End Sub
+
+    Public Function Tous(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Tous(x)))
+    End Function
 End Module
