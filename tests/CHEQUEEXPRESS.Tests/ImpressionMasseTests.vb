@@ -70,20 +70,17 @@ Public Class ImpressionMasseTests
     Public Sub LotDeDeux_DeuxChequesImprimesEtEnregistres()
         NouvelUtilisateur()
         Dim f = Demarrer()
-        Dim titre = "masse-" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        f.PrintDocumentPaysage.DocumentName = titre
-        f.PrintDocumentPortrait.DocumentName = titre
         Dim m As New Impression_masse()
         m.Show()
         m.DataGridView1.Rows.Add("125", "Jean Dupont", "Paris", "15 décembre 2026")
         m.DataGridView1.Rows.Add("1250,50", "Marie Martin", "Lyon", "15 décembre 2026")
         Dim avant = Historique()
-        Dim pages = Imprimer(Sub() m.Imprimer.PerformClick(), 2, titre)
+        Dim pages = Imprimer(Sub() m.Imprimer.PerformClick(), 2)
         Assert.Equal(2, pages.Count)
         Assert.Contains("Jean Dupont", pages(0))
-        Assert.Contains("cent vingt-cinq", pages(0))
+        Assert.Contains("cent vingt-cinq euros", pages(0))
         Assert.Contains("Marie Martin", pages(1))
-        Assert.Contains("mille deux cent cinquante", pages(1))
+        Assert.Contains("mille deux cent cinquante euros et cinquante centimes", pages(1))
         Assert.Equal(avant + 2, Historique())
         FermerTout()
     End Sub
