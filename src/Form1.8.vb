@@ -280,8 +280,9 @@ Partial Public Class Form1
 #Region "Fenêtre et menus"
 
     ''' <summary>
-    ''' Keeps the last texts for the next start, except when an import is restarting the program
-    ''' (RESTAURE_EXIT): the settings it has just written stay as they are.
+    ''' Keeps for the next start what Form1_Load reads back (the last texts, the back's labels and
+    ''' ticks, the custom document's size and fields), except when an import is restarting the
+    ''' program (RESTAURE_EXIT): the settings it has just written stay as they are.
     ''' </summary>
     Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If RESTAURE_EXIT = True Then Exit Sub
@@ -298,6 +299,21 @@ Partial Public Class Form1
         SaveSetting("AppNames", "PersoEnv", "d3Last", ComboDest3.Text)
         SaveSetting("AppNames", "PersoEnv", "d4Last", ComboDest4.Text)
         SaveSetting("AppNames", "PersoEnv", "d5Last", ComboDest5.Text)
+        SaveSetting("AppNames", "dosc", "lbnomc", LBNomTitulaire.Text)
+        SaveSetting("AppNames", "dosc", "lbdat", LBDate.Text)
+        SaveSetting("AppNames", "dosc", "lbc1", LBCommentaire1.Text)
+        SaveSetting("AppNames", "dosc", "lbc2", LBCommentaire2.Text)
+        Dim cles() As String = {"cbnumc", "cbnomc", "cbdat", "cbc1", "cbc2", "cbsing"}
+        Dim coches() As CheckBox = {CheckBox2, CheckBox3, CheckBox4, CheckBox5, CheckBox6, CheckBox7}
+        For i As Integer = 0 To 5
+            SaveSetting("AppNames", "dosc", cles(i), If(coches(i).Checked, "1", "0"))
+        Next
+        SaveSetting("AppNames", "pers", "haut", CStr(NumericUpDown1.Value))
+        SaveSetting("AppNames", "pers", "lar", CStr(NumericUpDown2.Value))
+        Dim champs() As TextBox = {TextBox6, TextBox7, TextBox8, TextBox9, TextBox10, TextBox11, TextBox12, TextBox13, TextBox14, TextBox15}
+        For i As Integer = 0 To 9
+            SaveSetting("AppNames", "pers", "c" & (i + 1), champs(i).Text)
+        Next
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged

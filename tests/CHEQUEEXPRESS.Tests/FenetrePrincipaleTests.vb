@@ -120,6 +120,31 @@ Public Class FenetrePrincipaleTests
         FermerTout()
     End Sub
 
+    ''' <summary>
+    ''' The back's labels and ticks and the custom document's size and fields are kept by the
+    ''' closing alone, a field cleared by unticking its box included.
+    ''' </summary>
+    <Fact>
+    Public Sub Fermeture_GardeDosEtDocumentPersonnalise()
+        NouvelUtilisateur()
+        Dim f = Demarrer()
+        Saisir(f, f.TextBox7, "Champ deux")
+        f.CheckBox17.Checked = False
+        f.CheckBox3.Checked = False
+        f.CheckBox7.Checked = True
+        f.LBNomTitulaire.Text = "Nom :"
+        f.LBCommentaire2.Text = "Note :"
+        f.NumericUpDown1.Value = 120
+        f.NumericUpDown2.Value = 180
+        FermerTout()
+
+        f = Demarrer()
+        Assert.Equal({True, False, True, False, False, True}, {f.CheckBox2.Checked, f.CheckBox3.Checked, f.CheckBox4.Checked, f.CheckBox5.Checked, f.CheckBox6.Checked, f.CheckBox7.Checked})
+        Assert.Equal({"Nom :", "Date :", "Note :", ""}, {f.LBNomTitulaire.Text, f.LBDate.Text, f.LBCommentaire2.Text, f.TextBox7.Text})
+        Assert.Equal({120D, 180D}, {f.NumericUpDown1.Value, f.NumericUpDown2.Value})
+        FermerTout()
+    End Sub
+
     <Fact>
     Public Sub FermetureApresImport_NeSauveRien()
         NouvelUtilisateur()
