@@ -181,6 +181,41 @@ Public Class FenetrePrincipaleTests
         FermerTout()
     End Sub
 
+    ''' <summary>
+    ''' The links reach the desktop's opener (here an xdg-open that writes down its argument) and
+    ''' the window stays open.
+    ''' </summary>
+    <Fact>
+    Public Sub Liens_OuvrentLaPageEtLaFenetreReste()
+        NouvelUtilisateur()
+        Dim dossier = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
+        Dim journal = Path.Combine(dossier, "liens.txt")
+        Directory.CreateDirectory(dossier)
+        File.WriteAllText(Path.Combine(dossier, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> '" & journal & "'" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & Path.Combine(dossier, "xdg-open")).WaitForExit()
+        Dim chemin = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", dossier & ":" & chemin)
+        Try
+            Dim f = Demarrer()
+            f.ContacterLauteurToolStripMenuItem.PerformClick()
+            f.ToolStripMenuItem2.PerformClick()
+            Repondre(Sub(d)
+                         CType(d, CHEQUE_EXPRESS.CommanderPro).Button1.PerformClick()
+                         d.Close()
+                     End Sub)
+            f.VersionComplèteToolStripMenuItem.PerformClick()
+            Dim attente = Diagnostics.Stopwatch.StartNew()
+            While (Not File.Exists(journal) OrElse File.ReadAllLines(journal).Length < 3) AndAlso attente.ElapsedMilliseconds < 10000
+                Threading.Thread.Sleep(100)
+            End While
+            Assert.Equal({"http://www.valtatro.example/", "http://www.valtatro.example/commander", "http://www.valtatro.example/contact"}, File.ReadAllLines(journal).OrderBy(Function(l) l).ToArray())
+            Assert.True(f.Visible)
+        Finally
+            Environment.SetEnvironmentVariable("PATH", chemin)
+            FermerTout()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Enregistrer_SauveLOngletAffiche()
         NouvelUtilisateur()
