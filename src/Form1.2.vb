@@ -83,9 +83,11 @@ Partial Public Class Form1
             b = CLng(Nombre Mod 10 ^ 3)
             Nombre \= 1000
             ' A multiplier of one writes nothing, so 1000 is "mille" and not "un mille". "mille"
-            ' never takes an s.
+            ' never takes an s, and before it "cents" and "quatre-vingts" lose theirs.
             If Nombre > 10 Then
                 Decompose(Nombre)
+                chaine = RTrim(chaine)
+                If chaine.EndsWith("ts") Then chaine = chaine.Remove(chaine.Length - 1)
             ElseIf Nombre > 1 Then
                 chaine &= " " & chiffre(Convert.ToInt16(Nombre))
             End If

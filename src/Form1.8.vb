@@ -75,27 +75,34 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Lets through digits, editing keys and one decimal comma; a point is taken as the comma.
+    ''' Lets through digits, editing keys and one decimal comma; a point is taken as the comma. At
+    ''' most two decimals (the cents that the words say).
     ''' </summary>
     Private Sub TextChiffre_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextChiffre.KeyPress
         If e.KeyChar = "."c Then e.KeyChar = ","c
-        If Char.IsDigit(e.KeyChar) Or Char.IsControl(e.KeyChar) Then Exit Sub
-        If e.KeyChar = ","c And Not TextChiffre.Text.Contains(",") Then Exit Sub
+        If Char.IsControl(e.KeyChar) Then Exit Sub
+        ' The digits after the comma once the key has taken the place of the selection.
+        Dim virgule As Integer = TextChiffre.Text.IndexOf(",")
+        Dim decimales As Integer = TextChiffre.TextLength - TextChiffre.SelectionLength - virgule - 1
+        If Char.IsDigit(e.KeyChar) And (virgule < 0 Or TextChiffre.SelectionStart <= virgule Or decimales < 2) Then Exit Sub
+        If e.KeyChar = ","c And virgule < 0 And TextChiffre.TextLength - TextChiffre.SelectionStart - TextChiffre.SelectionLength <= 2 Then Exit Sub
         e.Handled = True
     End Sub
 
     ''' <summary>
     ''' The amount in words, units then cents, with the currency names of the settings: singular
     ''' for one, plural above. 1250,50 gives "mille deux cent cinquante euros et cinquante
-    ''' centimes"; no cents, no cents part; an empty or zero amount leaves the box empty.
+    ''' centimes"; no cents, no cents part; an empty or zero amount leaves the box empty. After
+    ''' million(s) and milliard(s) the currency takes "de" ("un million d'euros").
     ''' </summary>
-    Private Sub TextChiffre_TextChanged(sender As Object, e As EventArgs) Handles TextChiffre.TextChanged
+    Public Sub TextChiffre_TextChanged(sender As Object, e As EventArgs) Handles TextChiffre.TextChanged
         Dim montant As Double = Math.Round(Val(Replace(TextChiffre.Text, ",", ".")), 2)
         Dim unites As Long = CLng(Int(montant))
         Dim centimes As Long = CLng((montant - unites) * 100)
         Dim somme As String = ""
         If unites > 0 Then
-            somme = NumberToFrenchWords(unites) & " " & If(unites = 1, MONNAIESING, MONNAIEPLUR)
+            Dim monnaie As String = If(unites = 1, MONNAIESING, MONNAIEPLUR)
+            somme = NumberToFrenchWords(unites) & If(unites Mod 1000000 <> 0, " ", If("aeiouyéè".Contains(LCase(Mid(monnaie, 1, 1))), " d'", " de ")) & monnaie
         End If
         If centimes > 0 Then
             If somme <> "" Then somme &= " et "

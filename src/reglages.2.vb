@@ -61,6 +61,8 @@ Partial Public Class reglages
         Form1.MONNAIEPLUR = TextMonnaiePluriel.Text
         SaveSetting("AppNames", "gen", "cep", TextCentimePluriel.Text)
         Form1.CENTIMEPLUR = TextCentimePluriel.Text
+        ' The amount in words on the main window takes the new currency names.
+        Form1.TextChiffre_TextChanged(Me, EventArgs.Empty)
 
         ' These two offsets go in the shared "gen" section, so they apply to every bank.
         Form1.DECX = NumericUpDown27.Value

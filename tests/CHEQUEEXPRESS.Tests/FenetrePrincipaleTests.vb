@@ -11,11 +11,7 @@ Public Class FenetrePrincipaleTests
     Public Sub Montant_SeulsChiffresEtUneVirgule_EnLettres()
         NouvelUtilisateur()
         Dim f = Demarrer()
-        For Each c In "12a.5,0"
-            Dim touche As New KeyPressEventArgs(c)
-            Declencher(f.TextChiffre, "OnKeyPress", touche)
-            If Not touche.Handled Then f.TextChiffre.AppendText(touche.KeyChar)
-        Next
+        Taper(f.TextChiffre, "12a.5,0")
         Assert.Equal("12,50", f.TextChiffre.Text)
         Assert.Equal("douze euros et cinquante centimes", f.TextBoxSommeChiffre.Text)
         f.TextChiffre.Text = "1250,50"
@@ -44,6 +40,29 @@ Public Class FenetrePrincipaleTests
         Assert.Equal("soixante-dix-sept", f.NumberToFrenchWords(77))
         Assert.Equal("mille", f.NumberToFrenchWords(1000))
         Assert.Equal("deux mille quatre-vingt-dix-neuf", f.NumberToFrenchWords(2099))
+        FermerTout()
+    End Sub
+
+    ''' <summary>
+    ''' Amounts typed key by key: two decimals at most, no s on "cent" and "vingt" before "mille",
+    ''' "de" after million(s) and milliard(s).
+    ''' </summary>
+    <Fact>
+    Public Sub Montant_TableDesMontantsEnLettres()
+        NouvelUtilisateur()
+        Dim f = Demarrer()
+        Dim table = {({"10,999", "10,99"}, "dix euros et quatre-vingt-dix-neuf centimes"),
+                     ({"200000", "200000"}, "deux cent mille euros"),
+                     ({"80000,8", "80000,8"}, "quatre-vingt mille euros et quatre-vingts centimes"),
+                     ({"1000000", "1000000"}, "un million d'euros"),
+                     ({"200000000", "200000000"}, "deux cents millions d'euros"),
+                     ({"3000000000", "3000000000"}, "trois milliards d'euros"),
+                     ({"1200001", "1200001"}, "un million deux cent mille un euros")}
+        For Each ligne In table
+            Taper(f.TextChiffre, ligne.Item1(0))
+            Assert.Equal(ligne.Item1(1), f.TextChiffre.Text)
+            Assert.Equal(ligne.Item2, f.TextBoxSommeChiffre.Text)
+        Next
         FermerTout()
     End Sub
 
@@ -232,6 +251,16 @@ Public Class FenetrePrincipaleTests
             Assert.Equal(onglet.Item3, File.ReadAllLines(Path.Combine(dossier, onglet.Item2))(0))
         Next
         FermerTout()
+    End Sub
+
+    ''' <summary>Types the text key by key at the end of the emptied field.</summary>
+    Private Sub Taper(champ As TextBox, texte As String)
+        champ.Clear()
+        For Each c In texte
+            Dim touche As New KeyPressEventArgs(c)
+            Declencher(champ, "OnKeyPress", touche)
+            If Not touche.Handled Then champ.AppendText(touche.KeyChar)
+        Next
     End Sub
 
     ''' <summary>Raises a control's event through its own On… method, as a key or a click does.</summary>

@@ -159,6 +159,31 @@ Public Class ReglagesTests
         FermerTout()
     End Sub
 
+    ''' <summary>
+    ''' The window as the main window opens it again and again: each entry shows its own page, and
+    ''' the currency words chosen there reach the amount in words at its closing.
+    ''' </summary>
+    <Fact>
+    Public Sub Entrees_MontrentLeurPage_LaMonnaieSuitDansLesMots()
+        NouvelUtilisateur()
+        Dim f = Demarrer()
+        f.TextChiffre.Text = "2000000"
+        Dim entrees = {(f.RèglagesDosDeChèquesToolStripMenuItem, "1"), (f.RéglagesToolStripMenuItem, "4"), (f.RéglageChèqueToolStripMenuItem, "0"),
+                       (f.RèglagesEnveloppesToolStripMenuItem, "2"), (f.RéglagesToolStripMenuItem, "4"), (f.RèglagesDosDeChèquesToolStripMenuItem, "1")}
+        For Each entree In entrees
+            Dim montrees As String = Nothing
+            Repondre(Sub(d)
+                         Dim r = CType(d, reglages)
+                         montrees = String.Join(",", r.TabControl1.TabPages.Cast(Of TabPage).Where(Function(p) p.Visible).Select(Function(p) r.TabControl1.TabPages.IndexOf(p)))
+                         r.TextMonnaiePluriel.Text = "dollars"
+                         r.Close()
+                     End Sub, Sub() entree.Item1.PerformClick())
+            Assert.Equal(entree.Item2, montrees)
+        Next
+        Assert.Equal("deux millions de dollars", f.TextBoxSommeChiffre.Text)
+        FermerTout()
+    End Sub
+
     <Fact>
     Public Sub PoliceChoisie_EstCelleDuChequeApresNouveauDemarrage()
         NouvelUtilisateur()
@@ -202,10 +227,10 @@ Public Class ReglagesTests
             Assert.Equal(CShort(l.Split("="c)(1)), r.LireReglageBanque(5, l.Split("="c)(0)))
         Next
 
-        ' Another shape: a key missing, an unknown key, a value that is not a whole number, a key
-        ' twice, a value the control cannot take. Each is refused and changes nothing.
+        ' Another shape: a key missing, an unknown key, a value that is not a number, a key twice,
+        ' a value the control cannot take. Each is refused and changes nothing.
         Dim autres = lignes.Select(Function(l) l.Split("="c)(0) & "=60").ToList()
-        Dim mauvais = {autres.Take(14), autres.Concat({"XX=1"}), autres.Take(14).Concat({"SH=6,5"}),
+        Dim mauvais = {autres.Take(14), autres.Concat({"XX=1"}), autres.Take(14).Concat({"SH=six"}),
                        autres.Take(14).Concat({"SG=60"}), autres.Take(14).Concat({"SH=99999"})}
         For Each m In mauvais
             File.WriteAllLines(fichier, m)
@@ -215,6 +240,12 @@ Public Class ReglagesTests
                                  Sub() r.Button20.PerformClick()))
         r.ExporterReglageBanque(fichier)
         Assert.Equal(lignes, File.ReadAllLines(fichier))
+        ' A position with a decimal, as typed, comes back as the export wrote it.
+        r.DestinataireGauche.Value = 60.5D
+        r.ExporterReglageBanque(fichier)
+        r.DestinataireGauche.Value = 8
+        Assert.True(r.ImporterReglageBanque(fichier))
+        Assert.Equal(60.5D, r.DestinataireGauche.Value)
         File.Delete(fichier)
         FermerTout()
     End Sub
