@@ -611,9 +611,9 @@ Partial Public Class Form1
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
-        ' The landscape document is assigned first, then the preview is invalidated so it redraws
+        ' The landscape document, on the cheque's page, is handed to the preview, which redraws
         ' from that document.
-        PrintPreviewControl1.Document = PrintDocumentPaysage
-        PrintPreviewControl1.InvalidatePreview()
+        Format_Cheque(True)
+        Montrer_Apercu(PrintPreviewControl1, PrintDocumentPaysage)
     End Sub
 End Class

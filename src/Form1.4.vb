@@ -34,6 +34,7 @@ Partial Public Class Form1
 
                 PrintPreviewDialog1.Height = Me.Height
                 PrintPreviewDialog1.Width = Me.Width
+                Montrer_Apercu(PrintPreviewDialog1.PrintPreviewControl, PrintPreviewDialog1.Document)
                 PrintPreviewDialog1.ShowDialog()
             End With
         Else     'Si on choisit portrait
@@ -52,6 +53,7 @@ Partial Public Class Form1
                 ' tall portrait page.
                 PrintPreviewDialog1.Height = Me.Width + 15
                 PrintPreviewDialog1.Width = Me.Height
+                Montrer_Apercu(PrintPreviewDialog1.PrintPreviewControl, PrintPreviewDialog1.Document)
                 PrintPreviewDialog1.ShowDialog()
             End With
         End If

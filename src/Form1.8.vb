@@ -324,6 +324,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
+        If TabControl1.SelectedTab Is TabPage1 Then Button3_Click(sender, e)
         If TabControl1.SelectedTab Is TabPage2 Then Lancer_Apercu_mini()
         If TabControl1.SelectedTab Is TabPage3 Then Lancer_Apercu_enveloppe_mini()
     End Sub

@@ -49,6 +49,7 @@ Partial Public Class Form1
             PrintPreviewDialog1.Height = Me.Height
             PrintPreviewDialog1.Width = Me.Width
         End If
+        Montrer_Apercu(PrintPreviewDialog1.PrintPreviewControl, PrintPreviewDialog1.Document)
         PrintPreviewDialog1.ShowDialog()
     End Sub
 
@@ -96,16 +97,6 @@ Partial Public Class Form1
             PrintDocumentPaysage.DefaultPageSettings.PaperSize.Width = longueur
             PrintDocumentPaysage.DefaultPageSettings.PaperSize.Height = hauteur
         End If
-    End Sub
-
-    ''' <summary>
-    ''' The cheque tab's mini preview follows the amount, the payee, the place, the date, the bank
-    ''' and the orientation.
-    ''' </summary>
-    Private Sub Cheque_Modifie(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextChiffre.TextChanged, TextBoxSommeChiffre.TextChanged, ComboOrdre.TextChanged, ComboLieu.TextChanged, TextDate.TextChanged, ComboBanque.SelectedIndexChanged, RadioButtonVert.CheckedChanged
-        If TabControl1.SelectedTab IsNot TabPage1 Then Exit Sub
-        Format_Cheque(True)
-        Button3_Click(sender, e)
     End Sub
 
     ''' <summary>
@@ -246,6 +237,7 @@ Partial Public Class Form1
         ' The window is sized from the page in hundredths of an inch, with room for its tool bar.
         PrintPreviewDialog1.Width = document.DefaultPageSettings.PaperSize.Width + 60
         PrintPreviewDialog1.Height = document.DefaultPageSettings.PaperSize.Height + 120
+        Montrer_Apercu(PrintPreviewDialog1.PrintPreviewControl, PrintPreviewDialog1.Document)
         PrintPreviewDialog1.ShowDialog()
     End Sub
 
@@ -339,17 +331,56 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub Lancer_Apercu_mini()
         If GetSetting("AppNames", "ReglDos", "impVERT", "") = "0" Then
-            PrintPreviewControl1.Document = PrintDocumentDosDeChequePaysage
+            Montrer_Apercu(PrintPreviewControl1, PrintDocumentDosDeChequePaysage)
         Else
-            PrintPreviewControl1.Document = PrintDocumentDosdeChequePortrait
+            Montrer_Apercu(PrintPreviewControl1, PrintDocumentDosdeChequePortrait)
         End If
-        PrintPreviewControl1.InvalidatePreview()
     End Sub
 
     Public Sub Lancer_Apercu_enveloppe_mini()
-        PrintPreviewControl2.Document = Format_Enveloppe()
-        PrintPreviewControl2.InvalidatePreview()
+        Montrer_Apercu(PrintPreviewControl2, Format_Enveloppe())
     End Sub
+
+    ''' <summary>
+    ''' Hands document to a preview control, which draws it at once. Under Mono the control prints
+    ''' the preview through a PrintControllerWithStatusDialog: it reuses one left on the document by
+    ''' another preview (and then draws that preview's disposed pages), and its "Printing" window
+    ''' takes the keyboard focus from the field being typed in. The document gets one of its own
+    ''' that prints straight into this control, with no window (Windows sets its own).
+    ''' </summary>
+    Private Sub Montrer_Apercu(ByVal controle As PrintPreviewControl, ByVal document As PrintDocument)
+        Dim apercu As Reflection.FieldInfo = GetType(PrintPreviewControl).GetField("controller", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If apercu IsNot Nothing Then document.PrintController = New ApercuSansFenetre(apercu.GetValue(controle))
+        controle.Document = document
+        controle.InvalidatePreview()
+        controle.Update()
+    End Sub
+
+    Private Class ApercuSansFenetre
+        Inherits PrintControllerWithStatusDialog
+        Private ReadOnly apercu As PrintController
+
+        Public Sub New(ByVal apercu As PrintController)
+            MyBase.New(apercu)
+            Me.apercu = apercu
+        End Sub
+
+        Public Overrides Sub OnStartPrint(ByVal document As PrintDocument, ByVal e As PrintEventArgs)
+            apercu.OnStartPrint(document, e)
+        End Sub
+
+        Public Overrides Function OnStartPage(ByVal document As PrintDocument, ByVal e As PrintPageEventArgs) As Graphics
+            Return apercu.OnStartPage(document, e)
+        End Function
+
+        Public Overrides Sub OnEndPage(ByVal document As PrintDocument, ByVal e As PrintPageEventArgs)
+            apercu.OnEndPage(document, e)
+        End Sub
+
+        Public Overrides Sub OnEndPrint(ByVal document As PrintDocument, ByVal e As PrintEventArgs)
+            apercu.OnEndPrint(document, e)
+        End Sub
+    End Class
 
 #End Region
 End Class

@@ -79,7 +79,7 @@ Public Class ImpressionTests
         f.CheckBox1.Checked = True
         f.Lancer_Apercu_mini()
         Assert.Same(f.PrintDocumentDosdeChequePortrait, f.PrintPreviewControl1.Document)
-        f.ComboOrdre.Text = "Jean Dupont"
+        f.Button3.PerformClick()
         Assert.Same(f.PrintDocumentPaysage, f.PrintPreviewControl1.Document)
 
         ' A new user prints vertically: the page and the signature are turned.
@@ -89,7 +89,7 @@ Public Class ImpressionTests
         Assert.True(boite.Height > boite.Width)
 
         f.IMPRESSIONVERTICALE = 0
-        f.ComboLieu.Text = "Lyon"
+        f.Button3.PerformClick()
         Dim horizontale = Page(f.PrintDocumentPaysage)
         Assert.True(horizontale.Width > horizontale.Height)
         boite = Bleu(horizontale)
@@ -173,4 +173,72 @@ Public Class ImpressionTests
         Assert.Equal("", GetSetting("AppNames", "nor", Str(1), ""))
         FermerTout()
     End Sub
+
+    ''' <summary>
+    ''' Typing in a field whose text refreshes a mini preview: the field keeps the focus from key to
+    ''' key, and nothing half-typed joins its list.
+    ''' </summary>
+    <Fact>
+    Public Sub ApercuMini_LaSaisieGardeLeChamp()
+        NouvelUtilisateur()
+        Dim f = Demarrer()
+        For Each champ In {Tuple.Create(Of TabPage, Control)(f.TabPage1, f.ComboOrdre), Tuple.Create(Of TabPage, Control)(f.TabPage2, f.LBNumCompte),
+                           Tuple.Create(Of TabPage, Control)(f.TabPage3, f.ComboDest1)}
+            f.TabControl1.SelectedTab = champ.Item1
+            Application.DoEvents()
+            champ.Item2.Focus() : champ.Item2.Text = ""
+            For Each c In "12 rue"
+                champ.Item2.Text &= c
+                Application.DoEvents()
+                Assert.True(champ.Item2.Focused, champ.Item2.Name & " : " & champ.Item2.Text)
+            Next
+        Next
+        Assert.Empty(f.ComboDest1.Items)
+        FermerTout()
+    End Sub
+
+    ''' <summary>
+    ''' After the preview window of the cheque, of the envelope and of the back (both orientations),
+    ''' each shown with its page, the mini previews refresh with no error box.
+    ''' </summary>
+    <Fact>
+    Public Sub ApercuPuisApercuMini_PagesSansErreur()
+        NouvelUtilisateur()
+        Dim f = Demarrer()
+        Dim fenetres As New List(Of String)
+        Dim minuterie As New Timer With {.Interval = 300}
+        AddHandler minuterie.Tick, Sub()
+                                       For Each d In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso x IsNot f).ToList()
+                                           Dim apercu = TryCast(d, PrintPreviewDialog)
+                                           fenetres.Add(If(apercu Is Nothing, d.Text, "page " & Blanc(apercu.PrintPreviewControl)))
+                                           d.Close()
+                                       Next
+                                   End Sub
+        minuterie.Start()
+        For Each etape In {Sub() f.Aperçu.PerformClick(), Sub() f.Button3.PerformClick(), Sub() f.TabControl1.SelectedTab = f.TabPage3, Sub() f.Button13.PerformClick(),
+                           Sub() f.Button11.PerformClick(), Sub() f.TabControl1.SelectedTab = f.TabPage2, Sub() f.Button9.PerformClick(),
+                           Sub() SaveSetting("AppNames", "ReglDos", "impVERT", "0"), Sub() f.Button9.PerformClick(), Sub() f.Lancer_Apercu_mini()}
+            etape()
+            Dim attente = Diagnostics.Stopwatch.StartNew()
+            While attente.ElapsedMilliseconds < 1000
+                Application.DoEvents()
+            End While
+        Next
+        minuterie.Stop()
+        Assert.Equal({"page True", "page True", "page True", "page True"}, fenetres)
+        FermerTout()
+    End Sub
+
+    ''' <summary>Whether the preview control shows a page: white pixels on its grey.</summary>
+    Private Shared Function Blanc(apercu As PrintPreviewControl) As Boolean
+        Using bmp As New Bitmap(apercu.Width, apercu.Height)
+            apercu.DrawToBitmap(bmp, New Rectangle(Point.Empty, bmp.Size))
+            For x = 0 To bmp.Width - 1 Step 4
+                For y = 0 To bmp.Height - 1 Step 4
+                    If bmp.GetPixel(x, y).ToArgb() = Color.White.ToArgb() Then Return True
+                Next
+            Next
+        End Using
+        Return False
+    End Function
 End Class
