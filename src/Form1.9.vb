@@ -356,6 +356,10 @@ Partial Public Class Form1
         controle.Update()
     End Sub
 
+    ''' <summary>
+    ''' The preview's controller behind the type that Mono's preview control looks for, with no
+    ''' "Printing" window.
+    ''' </summary>
     Private Class ApercuSansFenetre
         Inherits PrintControllerWithStatusDialog
         Private ReadOnly apercu As PrintController
