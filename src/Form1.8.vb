@@ -244,8 +244,12 @@ Partial Public Class Form1
     ''' <summary>
     ''' TextBox6 to TextBox15 are the fields c1 to c10 of section pers.
     ''' </summary>
+    Private Function ChampsPersonnalises() As TextBox()
+        Return {TextBox6, TextBox7, TextBox8, TextBox9, TextBox10, TextBox11, TextBox12, TextBox13, TextBox14, TextBox15}
+    End Function
+
     Private Sub TextBoxPers_LostFocus(sender As Object, e As EventArgs) Handles TextBox6.LostFocus, TextBox7.LostFocus, TextBox8.LostFocus, TextBox9.LostFocus, TextBox10.LostFocus, TextBox11.LostFocus, TextBox12.LostFocus, TextBox13.LostFocus, TextBox14.LostFocus, TextBox15.LostFocus
-        Dim champ As Integer = Array.IndexOf({TextBox6, TextBox7, TextBox8, TextBox9, TextBox10, TextBox11, TextBox12, TextBox13, TextBox14, TextBox15}, sender) + 1
+        Dim champ As Integer = Array.IndexOf(ChampsPersonnalises(), sender) + 1
         SaveSetting("AppNames", "pers", "c" & champ, CType(sender, TextBox).Text)
     End Sub
 
@@ -317,7 +321,7 @@ Partial Public Class Form1
         Next
         SaveSetting("AppNames", "pers", "haut", CStr(NumericUpDown1.Value))
         SaveSetting("AppNames", "pers", "lar", CStr(NumericUpDown2.Value))
-        Dim champs() As TextBox = {TextBox6, TextBox7, TextBox8, TextBox9, TextBox10, TextBox11, TextBox12, TextBox13, TextBox14, TextBox15}
+        Dim champs() As TextBox = ChampsPersonnalises()
         For i As Integer = 0 To 9
             SaveSetting("AppNames", "pers", "c" & (i + 1), champs(i).Text)
         Next

@@ -341,6 +341,9 @@ Partial Public Class Form1
         Montrer_Apercu(PrintPreviewControl2, Format_Enveloppe())
     End Sub
 
+    ''' <summary>Mono's preview control keeps its preview controller here (Windows has none).</summary>
+    Private Shared ReadOnly APERCU_DU_CONTROLE As Reflection.FieldInfo = GetType(PrintPreviewControl).GetField("controller", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
     ''' <summary>
     ''' Hands document to a preview control, which draws it at once. Under Mono the control prints
     ''' the preview through a PrintControllerWithStatusDialog: it reuses one left on the document by
@@ -349,8 +352,7 @@ Partial Public Class Form1
     ''' that prints straight into this control, with no window (Windows sets its own).
     ''' </summary>
     Private Sub Montrer_Apercu(ByVal controle As PrintPreviewControl, ByVal document As PrintDocument)
-        Dim apercu As Reflection.FieldInfo = GetType(PrintPreviewControl).GetField("controller", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        If apercu IsNot Nothing Then document.PrintController = New ApercuSansFenetre(apercu.GetValue(controle))
+        If APERCU_DU_CONTROLE IsNot Nothing Then document.PrintController = New ApercuSansFenetre(APERCU_DU_CONTROLE.GetValue(controle))
         controle.Document = document
         controle.InvalidatePreview()
         controle.Update()
