@@ -64,6 +64,9 @@ Public Class Export_Import
             Dim values As New Dictionary(Of String, Object)()
             For Each valueName As String In key.GetValueNames()
                 values(valueName) = key.GetValue(valueName)
+                ' A binary value goes out as a list of numbers, not as base64 text, so that the
+                ' import can tell it from a string.
+                If TypeOf values(valueName) Is Byte() Then values(valueName) = Array.ConvertAll(CType(values(valueName), Byte()), Function(b) CInt(b))
             Next
             resultDict("Values") = values
 
@@ -118,7 +121,8 @@ Public Class Export_Import
             Dim jsonContent As String = File.ReadAllText(sfilepath)
 
             ' Parsing du JSON
-            Dim json = JObject.Parse(jsonContent)
+            ' Strings are read as they are: a date-like text stays text.
+            Dim json = JObject.Load(New JsonTextReader(New StringReader(jsonContent)) With {.DateParseHandling = DateParseHandling.None})
             Dim dict As Dictionary(Of String, Object) = ConvertJObjectToDictionary(CType(json, JObject))
 
             ' Import dans le registre
@@ -187,8 +191,21 @@ Public Class Export_Import
                 ' A file of another shape fails this cast; the exception reaches the caller's
                 ' Catch, and values already written by earlier calls stay written.
                 Dim values As Dictionary(Of String, Object) = CType(registryData("Values"), Dictionary(Of String, Object))
+                ' Each value takes back the kind that the export wrote: a number is a DWORD (a QWORD
+                ' past its range), a list of numbers is binary, a list of texts a multi-string.
                 For Each kvp As KeyValuePair(Of String, Object) In values
-                    key.SetValue(kvp.Key, kvp.Value)
+                    Dim liste = TryCast(kvp.Value, List(Of Object))
+                    If TypeOf kvp.Value Is Long AndAlso kvp.Value >= Integer.MinValue AndAlso kvp.Value <= Integer.MaxValue Then
+                        key.SetValue(kvp.Key, CInt(kvp.Value))
+                    ElseIf TypeOf kvp.Value Is Long Then
+                        key.SetValue(kvp.Key, kvp.Value, Microsoft.Win32.RegistryValueKind.QWord)
+                    ElseIf liste IsNot Nothing AndAlso liste.Count > 0 AndAlso liste.All(Function(x) TypeOf x Is Long) Then
+                        key.SetValue(kvp.Key, liste.Select(Function(x) CByte(x)).ToArray())
+                    ElseIf liste IsNot Nothing Then
+                        key.SetValue(kvp.Key, liste.Select(Function(x) CStr(x)).ToArray())
+                    Else
+                        key.SetValue(kvp.Key, kvp.Value)
+                    End If
                 Next
             End If
 

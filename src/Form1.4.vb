@@ -205,7 +205,10 @@ Partial Public Class Form1
             ' PictureBox4 must hold an image whenever CheckBox7 is checked, since bm is
             ' dereferenced just below.
             bm = PictureBox4.Image
+            Dim ancienne As Image = Me.PictureBox4b.Image
             Me.PictureBox4b.Image = bm.GetThumbnailImage(206, 135, Nothing, System.IntPtr.Zero)
+            ' The thumbnail replaced is released, unless the portrait back handed it to PictureBox4.
+            If ancienne IsNot Nothing AndAlso ancienne IsNot PictureBox4.Image Then ancienne.Dispose()
             Dim hauteur_image, largeur_image As Single
             hauteur_image = 70
             ' Height is fixed at 70 hundredths of an inch and width keeps the image's aspect

@@ -256,10 +256,10 @@ Partial Public Class Form1
         ' Converting NumericUpDown values to Short throws if they fall outside the Short range.
         Dim hauteur As Short = NumericUpDown1.Value
         Dim largeur As Short = NumericUpDown2.Value
-        ' Millimetres times 3.98 give the size in hundredths of an inch. Example: 100 mm gives
-        ' 398.
-        PrintPersonnalise.DefaultPageSettings.PaperSize.Height = hauteur * 3.98
-        PrintPersonnalise.DefaultPageSettings.PaperSize.Width = largeur * 3.98
+        ' Millimetres divided by 0.254 give the size in hundredths of an inch, as for the field
+        ' positions. Example: 100 mm gives 394.
+        PrintPersonnalise.DefaultPageSettings.PaperSize.Height = hauteur / 2.54 * 10
+        PrintPersonnalise.DefaultPageSettings.PaperSize.Width = largeur / 2.54 * 10
 
         PrintPersonnalise.Print()
     End Sub
@@ -290,8 +290,8 @@ Partial Public Class Form1
 
         Dim hauteur As Short = NumericUpDown1.Value
         Dim largeur As Short = NumericUpDown2.Value
-        PrintPersonnalise.DefaultPageSettings.PaperSize.Height = hauteur * 3.98
-        PrintPersonnalise.DefaultPageSettings.PaperSize.Width = largeur * 3.98
+        PrintPersonnalise.DefaultPageSettings.PaperSize.Height = hauteur / 2.54 * 10
+        PrintPersonnalise.DefaultPageSettings.PaperSize.Width = largeur / 2.54 * 10
 
         PrintPreviewDialog1.ShowIcon = False
         PrintPreviewDialog1.Top = 0
@@ -333,6 +333,7 @@ Partial Public Class Form1
                     FileHandle.WriteLine(CheckBox1.Checked)
                     FileHandle.Close()
                 Catch ex As Exception
+                    MsgBox("Erreur lors de l'enregistrement : " & ex.Message, MsgBoxStyle.Exclamation)
                 End Try
             End If
         End If
@@ -363,6 +364,7 @@ Partial Public Class Form1
                     FileHandle.WriteLine(CheckBox7.Checked)
                     FileHandle.Close()
                 Catch ex As Exception
+                    MsgBox("Erreur lors de l'enregistrement : " & ex.Message, MsgBoxStyle.Exclamation)
                 End Try
             End If
         End If
@@ -399,6 +401,7 @@ Partial Public Class Form1
                     FileHandle.WriteLine(CheckBox15.Checked)
                     FileHandle.Close()
                 Catch ex As Exception
+                    MsgBox("Erreur lors de l'enregistrement : " & ex.Message, MsgBoxStyle.Exclamation)
                 End Try
             End If
         End If
@@ -445,6 +448,7 @@ Partial Public Class Form1
                     FileHandle.WriteLine(NumericUpDown2.Value)
                     FileHandle.Close()
                 Catch ex As Exception
+                    MsgBox("Erreur lors de l'enregistrement : " & ex.Message, MsgBoxStyle.Exclamation)
                 End Try
             End If
         End If

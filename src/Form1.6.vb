@@ -286,9 +286,10 @@ Partial Public Class Form1
         Dim out As String = ""
         Dim reg_subKey As String
         Dim osEtBits As String
-        osEtBits = getOSPlatForm2()
+        ' The name without its bitness: "Seven-64" gives "Seven".
+        osEtBits = Split(getOSPlatForm2(), "-")(0)
 
-        If osEtBits = "Vista" Or osEtBits = "Seven" Or osEtBits = "W8" Or osEtBits = "W10" Then
+        If osEtBits = "Vista" Or osEtBits = "Seven" Or osEtBits = "W8" Or osEtBits = "W10" Or osEtBits = "W11" Then
             Try
                 reg_subKey = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\Shell\Associations\UrlAssociations\http\UserChoice", "Progid", Nothing)
                 If reg_subKey IsNot Nothing Then
@@ -334,7 +335,7 @@ Partial Public Class Form1
             str11 = My.Computer.Info.OSFullName
 
             If UCase(str11).Contains("8") Then
-                str0 = "8"
+                str0 = "W8"
             End If
 
             If UCase(str11).Contains("7") Or UCase(str11).Contains("SEVEN") Then
@@ -507,8 +508,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Appends one printed cheque to the Historique table through CNXSTRING. Insert errors are
-    ''' swallowed, and the connection is closed either way.
+    ''' Appends one printed cheque to the Historique table through CNXSTRING. An insert error is
+    ''' shown in a message, and the connection is closed either way.
     ''' </summary>
     Public Sub EnregistrerHistoriqueCheque(ByVal strMontant As String, ByVal strBeneficiaire As String, ByVal strBanque As String)
         ' -- CONNECTION a la BDD --
@@ -543,6 +544,7 @@ Partial Public Class Form1
             Command.ExecuteNonQuery()
 
         Catch ex As Exception
+            MsgBox("Le chèque n'a pas pu être enregistré dans l'historique : " & ex.Message, MsgBoxStyle.Exclamation)
 
         End Try
 

@@ -250,6 +250,13 @@ Public Class FenetrePrincipaleTests
             f.EnregistrerToolStripMenuItem.PerformClick()
             Assert.Equal(onglet.Item3, File.ReadAllLines(Path.Combine(dossier, onglet.Item2))(0))
         Next
+        ' A place where no file can be written: a message says so.
+        MessagesFermes = 0
+        AddHandler Application.Idle, AddressOf Fermer_Messages
+        ChoisirFichier("/proc/perso.per")
+        f.EnregistrerToolStripMenuItem.PerformClick()
+        RemoveHandler Application.Idle, AddressOf Fermer_Messages
+        Assert.Equal(1, MessagesFermes)
         FermerTout()
     End Sub
 

@@ -83,6 +83,19 @@ Public Module Programme
                  End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Closes each message box that is open, as its OK button does; an Application.Idle handler.
+    ''' </summary>
+    Public Sub Fermer_Messages(sender As Object, e As EventArgs)
+        For Each m In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+            MessagesFermes += 1
+            m.DialogResult = DialogResult.OK
+        Next
+    End Sub
+
+    ''' <summary>How many message boxes Fermer_Messages has closed.</summary>
+    Public MessagesFermes As Integer
+
     Public Function Tous(c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Tous(x)))
     End Function
