@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Net
 Imports System.Web
-Imports NewtonSoft.json
+Imports Newtonsoft.Json
 Imports System.Drawing.Printing
 
 Partial Public Class Form1

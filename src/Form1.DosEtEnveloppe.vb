@@ -1,6 +1,5 @@
 Imports System.Drawing.Printing
 Imports System.Drawing
-Imports Microsoft.Office.Interop
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

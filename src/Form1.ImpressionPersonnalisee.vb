@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Drawing.Printing
-Imports Microsoft.Office.Interop
 Imports System
 Imports System.Data.OleDb
 

@@ -1,6 +1,4 @@
-Imports CHEQUE_EXPRESS.FGCheques
 Imports System.Math
-Imports Excel = Microsoft.Office.Interop.Excel
 Imports System.Drawing.Printing
 Imports Newtonsoft.Json
 Imports Microsoft.Win32

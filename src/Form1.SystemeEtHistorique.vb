@@ -1,5 +1,3 @@
-Imports Excel = Microsoft.Office.Interop.Excel ' a installer microsoft excel 2007 redistributable https://www.microsoft.com/en-us/download/confirmation.aspx?id=3508
-
 Imports System.Drawing.Printing
 Imports System.Runtime.InteropServices
 Imports System.Net.Mail

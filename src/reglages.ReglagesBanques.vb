@@ -1,9 +1,6 @@
 Imports Microsoft.VisualBasic.FileIO
 Imports System.Data.OleDb
 Imports System.Runtime.InteropServices.Marshal
-Imports CHEQUE_EXPRESS.CLasseImport
-Imports CHEQUE_EXPRESS.ClasseApp
-Imports CHEQUE_EXPRESS.ClasseMessages
 Imports CHEQUE_EXPRESS.reglages
 
 
