@@ -47,7 +47,7 @@ Partial Public Class Form1
     ''' Appends words to chaine, largest group first, each with a leading space, then recurses on
     ''' the remainder. 1250 gives "mille deux cent cinquante".
     ''' </summary>
-    Private Function Decompose(ByVal Nombre As Long) As String
+    Private Sub Decompose(ByVal Nombre As Long)
         Dim b As Long
         If Nombre >= 10 ^ 9 Then
             b = CLng(Nombre Mod 10 ^ 9)
@@ -151,7 +151,7 @@ Partial Public Class Form1
         ElseIf Nombre < 10 Then
             chaine &= " " & chiffre(Convert.ToInt16(Nombre))
         End If
-    End Function
+    End Sub
 #End Region
 
     Public NOMPROGRAMME As String = "Chèque Express"
