@@ -19,7 +19,7 @@ Public Class CommanderPro
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Form1.LancerPageWeb3("http://www.valtatro.example/commander")
+        Form1.LancerPageWeb("http://www.valtatro.example/commander")
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click

@@ -354,11 +354,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ContacterLauteurToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ContacterLauteurToolStripMenuItem.Click
-        LancerPageWeb3("http://www.valtatro.example/contact")
+        LancerPageWeb("http://www.valtatro.example/contact")
     End Sub
 
     Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
-        LancerPageWeb3("http://www.valtatro.example/")
+        LancerPageWeb("http://www.valtatro.example/")
     End Sub
 #End Region
 End Class

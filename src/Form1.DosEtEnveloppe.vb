@@ -107,7 +107,7 @@ Partial Public Class Form1
     ''' Draws the landscape cheque back. Each checked field prints a label and its value at
     ''' positions stored under ReglDos, plus an optional scaled signature.
     ''' </summary>
-    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentDosDeChequePaysage.PrintPage
+    Private Sub PrintDocumentDosDeChequePaysage_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentDosDeChequePaysage.PrintPage
 
         If LASERCENTRAL = False Then
             DECX_Laser = 0
@@ -522,7 +522,7 @@ Partial Public Class Form1
 
 #Region "impression mini"
 
-    Private Sub Button11_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         Lancer_Apercu_enveloppe_mini()
     End Sub
 

@@ -169,18 +169,18 @@ Partial Public Class Form1
     End Function
 
 
-    Public Sub EnvoyerPHP(str0 As String)
+    Public Sub EnvoyerPHP(message As String)
         Try
             Dim machaine As String
             machaine = System.Environment.MachineName & "\" & System.Environment.UserName
             machaine = machaine.Replace(" ", "_")
-            Dim lienn = "http://www.valtatro.example/lanc/cheque/am1.php?machaine=" & machaine + "|" + str0 + "|" + VERSION_COURANTE
+            Dim lienn = "http://www.valtatro.example/lanc/cheque/am1.php?machaine=" & machaine + "|" + message + "|" + VERSION_COURANTE
             lienn = lienn.Replace(" ", "_")
             ' Spaces and ampersands are replaced so the pipe-separated text stays one query value.
             ' The rest of the text is not URL-encoded.
             lienn = lienn.Replace("&", "Etcom")
             Dim newThread As System.Threading.Thread
-            newThread = New System.Threading.Thread(AddressOf accespageAsyncNew)
+            newThread = New System.Threading.Thread(AddressOf AccederPage)
             Dim parms(0) As Object
             parms(0) = lienn
             newThread.Start(parms)
@@ -214,7 +214,7 @@ Partial Public Class Form1
                 lienn = lienn.Replace("&", "Etcom")
                 MsgBox(str0)
                 Dim newThread As System.Threading.Thread
-                newThread = New System.Threading.Thread(AddressOf accespageAsyncNew)
+                newThread = New System.Threading.Thread(AddressOf AccederPage)
                 Dim parms(0) As Object
                 parms(0) = lienn
                 newThread.Start(parms)
@@ -229,16 +229,16 @@ Partial Public Class Form1
     ''' Thread entry point. param must be an Object array holding the URL at index 0. The Boolean
     ''' result is lost when it runs as a thread start.
     ''' </summary>
-    Function accespageAsyncNew(param As Object) As Boolean
+    Function AccederPage(param As Object) As Boolean
         ' This sets TLS 1.2 for every later request in the process, not just this one.
         ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
 
         Dim result As Boolean = False
 
-        Dim urlTotAccess As String = param(0)
+        Dim url As String = param(0)
 
         Try
-            Dim request As HttpWebRequest = WebRequest.Create(urlTotAccess)
+            Dim request As HttpWebRequest = WebRequest.Create(url)
             Dim response As HttpWebResponse = request.GetResponse()
             If response.StatusCode = HttpStatusCode.OK Then
                 result = True
@@ -256,7 +256,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Button23_Click_1(sender As Object, e As EventArgs) Handles Button23.Click
+    Private Sub Button23_Click(sender As Object, e As EventArgs) Handles Button23.Click
         EnregistrerHistoriqueCheque(TextChiffre.Text, ComboOrdre.Text, ComboBanque.Text)
     End Sub
 
@@ -264,14 +264,14 @@ Partial Public Class Form1
     ''' Opens a link through the default handler, then Chrome, then ShellExecute with show-normal
     ''' (1). Each step runs only if the previous one threw.
     ''' </summary>
-    Public Sub LancerPageWeb3(ByVal lien As String)
+    Public Sub LancerPageWeb(ByVal lien As String)
         Try
             Process.Start(lien)
         Catch ex As Exception
             Try
                 Process.Start("chrome", lien)
             Catch ex3 As Exception
-                Dim resultat As String = ShellExecute(0, "Open", lien, "", "", 1)
+                ShellExecute(0, "Open", lien, "", "", 1)
             End Try
         End Try
     End Sub
@@ -285,7 +285,7 @@ Partial Public Class Form1
         Dim reg_subKey As String
         Dim osEtBits As String
         ' The name without its bitness: "Seven-64" gives "Seven".
-        osEtBits = Split(getOSPlatForm2(), "-")(0)
+        osEtBits = Split(getOSPlatFormNavigateur(), "-")(0)
 
         If osEtBits = "Vista" Or osEtBits = "Seven" Or osEtBits = "W8" Or osEtBits = "W10" Or osEtBits = "W11" Then
             Try
@@ -300,7 +300,7 @@ Partial Public Class Form1
                 Else
                     out = ""
                 End If
-            Catch exX6 As Exception
+            Catch ex As Exception
                 out = ""
             End Try
             Return (out)
@@ -314,7 +314,7 @@ Partial Public Class Form1
                 Else
                     out = ""
                 End If
-            Catch exX6 As Exception
+            Catch ex As Exception
                 out = ""
             End Try
             Return (out)
@@ -325,43 +325,43 @@ Partial Public Class Form1
     ''' Later tests overwrite earlier ones, so their order decides the name. Any "8" or "7" in the
     ''' full OS name matches. The result looks like "Seven-64", or "-64" when nothing matches.
     ''' </summary>
-    Function getOSPlatForm2() As String
-        Dim str0 As String = "" 'nom du systeme
-        Dim str11 As String
+    Function getOSPlatFormNavigateur() As String
+        Dim nomSysteme As String = "" 'nom du systeme
+        Dim nomComplet As String
 
         Try
-            str11 = My.Computer.Info.OSFullName
+            nomComplet = My.Computer.Info.OSFullName
 
-            If UCase(str11).Contains("8") Then
-                str0 = "W8"
+            If UCase(nomComplet).Contains("8") Then
+                nomSysteme = "W8"
             End If
 
-            If UCase(str11).Contains("7") Or UCase(str11).Contains("SEVEN") Then
-                str0 = "Seven"
+            If UCase(nomComplet).Contains("7") Or UCase(nomComplet).Contains("SEVEN") Then
+                nomSysteme = "Seven"
             End If
 
-            If UCase(str11).Contains("WINDOWS 11") Then
-                str0 = "W11"
+            If UCase(nomComplet).Contains("WINDOWS 11") Then
+                nomSysteme = "W11"
             End If
 
-            If UCase(str11).Contains("WINDOWS 10") Then
-                str0 = "W10"
+            If UCase(nomComplet).Contains("WINDOWS 10") Then
+                nomSysteme = "W10"
             End If
 
-            If UCase(str11).Contains("XP") Then
-                str0 = "XP"
+            If UCase(nomComplet).Contains("XP") Then
+                nomSysteme = "XP"
             End If
 
-            If UCase(str11).Contains("VISTA") Then
-                str0 = "Vista"
+            If UCase(nomComplet).Contains("VISTA") Then
+                nomSysteme = "Vista"
             End If
 
 
 
-            getOSPlatForm2 = str0 + "-" + nbdeBits()
+            getOSPlatFormNavigateur = nomSysteme + "-" + nbdeBits()
 
         Catch ex As Exception
-            getOSPlatForm2 = ""
+            getOSPlatFormNavigateur = ""
         End Try
     End Function
 
@@ -551,10 +551,10 @@ Partial Public Class Form1
 
     Private Sub SupprimerLhistoriqueToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SupprimerLhistoriqueToolStripMenuItem.Click
 
-        Dim response As String
+        Dim response As DialogResult
         ' No is the default button, so pressing Enter keeps the history.
         response = MessageBox.Show("Etes-vous sûr de vouloir effacer l'historique des chèques émis ?", "EFFACER L'HISTORIQUE DES CHÈQUES", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
-        If response = vbYes Then
+        If response = DialogResult.Yes Then
 
             Dim userDir As String
             userDir = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
@@ -567,44 +567,42 @@ Partial Public Class Form1
         End Sub
 
     ''' <summary>
-    ''' Same order rule as getOSPlatForm2, with "XX" when no name matches and "erreur" on failure.
-    ''' Example: "W8-32".
+    ''' Same order rule as getOSPlatFormNavigateur, with "XX" when no name matches and "erreur" on
+    ''' failure. Example: "W8-32".
     ''' </summary>
     Public Function getOSPlatForm() As String
 
-        Dim str0 = "XX" 'architecture windowsXP-7-8
-        Dim str1 = "xx" 'processor architecture
+        Dim nomSysteme = "XX" 'architecture windowsXP-7-8
+        Dim bits = "xx" 'processor architecture
 
         Try
-            Dim str11 As String
-            Dim str12 As String
+            Dim nomComplet As String
 
-            str11 = My.Computer.Info.OSFullName
-            str12 = My.Computer.Info.OSPlatform ' CLR ?-
+            nomComplet = My.Computer.Info.OSFullName
 
-            If UCase(str11).Contains("XP") Then
-                str0 = "XP"
+            If UCase(nomComplet).Contains("XP") Then
+                nomSysteme = "XP"
             End If
 
-            If UCase(str11).Contains("VISTA") Then
-                str0 = "Vista"
+            If UCase(nomComplet).Contains("VISTA") Then
+                nomSysteme = "Vista"
             End If
 
-            If UCase(str11).Contains("7") Or UCase(str11).Contains("SEVEN") Then
-                str0 = "Seven"
+            If UCase(nomComplet).Contains("7") Or UCase(nomComplet).Contains("SEVEN") Then
+                nomSysteme = "Seven"
             End If
 
-            If UCase(str11).Contains("WINDOWS 8") Then
-                str0 = "W8" ' Windows Embedded 8
+            If UCase(nomComplet).Contains("WINDOWS 8") Then
+                nomSysteme = "W8" ' Windows Embedded 8
             End If
 
-            If UCase(str11).Contains("WINDOWS 10") Then
-                str0 = "W10"
+            If UCase(nomComplet).Contains("WINDOWS 10") Then
+                nomSysteme = "W10"
             End If
 
-            str1 = nbdeBits()
+            bits = nbdeBits()
 
-            getOSPlatForm = str0 + "-" + str1
+            getOSPlatForm = nomSysteme + "-" + bits
 
         Catch ex As Exception
             getOSPlatForm = "erreur"

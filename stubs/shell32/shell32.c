@@ -1,5 +1,5 @@
 /* Stand-in for the one call the program makes into Windows' shell32.dll: ShellExecuteA, with
-   which LancerPageWeb3 opens a web page. It hands lpFile to the desktop's opener, xdg-open,
+   which LancerPageWeb opens a web page. It hands lpFile to the desktop's opener, xdg-open,
    found on PATH, and answers as Windows does: a value above 32 when the opener started, 2
    (file not found) when it could not be started. The opener is waited for in a thread of its
    own, so that it leaves no zombie process. Mono reaches it through the dllmap in
