@@ -10,7 +10,7 @@ Partial Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' This is set before any network call in this method. It applies to the whole process.
-        Net.ServicePointManager.SecurityProtocol = 3072  'SecurityProtocolType.TLS1.2
+        Net.ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
 
         Dim ecran800x600_X As Long
         Dim ecran800x600_Y As Long
@@ -195,13 +195,13 @@ Partial Public Class Form1
             End If
         End If
 
-        Dim nsectt As Short 'numéro de la section
+        Dim numeroBanque As Short 'numéro de la banque
 
         ' The string is converted to Short implicitly. It must be numeric and within ComboBanque's
         ' item range, otherwise an exception is thrown.
-        nsectt = GetSetting("AppNames", "nsect", "BQ", "2")
+        numeroBanque = GetSetting("AppNames", "nsect", "BQ", "2")
 
-        ComboBanque.SelectedIndex = nsectt
+        ComboBanque.SelectedIndex = numeroBanque
 
 
         Dim DateAujourdhui As Date  'déclaration de le variable date
@@ -320,13 +320,13 @@ Partial Public Class Form1
         CBNumCompte.Text = GetSetting("AppNames", "dosc", "ncLast", "")
 
         Dim CPTT As Integer
-        Dim VEC_NOM_TIULAIRE(30) As String
+        Dim VEC_NOM_TITULAIRE(30) As String
 
         For CPTT = 1 To 30
 
-            VEC_NOM_TIULAIRE(CPTT) = GetSetting("AppNames", "dosc", "nomc" & Str(CPTT), "")
-            If VEC_NOM_TIULAIRE(CPTT) <> "" Then
-                CBNomTitulaire.Items.Add(VEC_NOM_TIULAIRE(CPTT))
+            VEC_NOM_TITULAIRE(CPTT) = GetSetting("AppNames", "dosc", "nomc" & Str(CPTT), "")
+            If VEC_NOM_TITULAIRE(CPTT) <> "" Then
+                CBNomTitulaire.Items.Add(VEC_NOM_TITULAIRE(CPTT))
             End If
         Next
 
@@ -340,31 +340,31 @@ Partial Public Class Form1
         LBCommentaire2.Text = GetSetting("AppNames", "dosc", "lbc2", "Commentaire 2 :")
 
 
-        Dim CBBSENU As String
-        CBBSENU = GetSetting("AppNames", "dosc", "cbnumc", "1")
-        If CBBSENU = "1" Then CheckBox2.Checked = True
-        CBBSENU = GetSetting("AppNames", "dosc", "cbnomc", "1")
-        If CBBSENU = "1" Then CheckBox3.Checked = True
+        Dim CASECOCHEE As String
+        CASECOCHEE = GetSetting("AppNames", "dosc", "cbnumc", "1")
+        If CASECOCHEE = "1" Then CheckBox2.Checked = True
+        CASECOCHEE = GetSetting("AppNames", "dosc", "cbnomc", "1")
+        If CASECOCHEE = "1" Then CheckBox3.Checked = True
 
-        CBBSENU = GetSetting("AppNames", "dosc", "cbdat", "1")
-        If CBBSENU = "1" Then CheckBox4.Checked = True
+        CASECOCHEE = GetSetting("AppNames", "dosc", "cbdat", "1")
+        If CASECOCHEE = "1" Then CheckBox4.Checked = True
 
-        CBBSENU = GetSetting("AppNames", "dosc", "cbc1", "0")
-        If CBBSENU = "1" Then CheckBox5.Checked = True
+        CASECOCHEE = GetSetting("AppNames", "dosc", "cbc1", "0")
+        If CASECOCHEE = "1" Then CheckBox5.Checked = True
 
-        CBBSENU = GetSetting("AppNames", "dosc", "cbc2", "0")
-        If CBBSENU = "1" Then CheckBox6.Checked = True
+        CASECOCHEE = GetSetting("AppNames", "dosc", "cbc2", "0")
+        If CASECOCHEE = "1" Then CheckBox6.Checked = True
 
-        CBBSENU = GetSetting("AppNames", "dosc", "cbsing", "0")
-        If CBBSENU = "1" Then CheckBox7.Checked = True
+        CASECOCHEE = GetSetting("AppNames", "dosc", "cbsing", "0")
+        If CASECOCHEE = "1" Then CheckBox7.Checked = True
 
 
-        Dim nsectt2 As Short 'numéro de la section
+        Dim numeroFormat As Short 'numéro du format d'enveloppe
 
-        nsectt2 = GetSetting("AppNames", "PersoEnv", "for", "0")
+        numeroFormat = GetSetting("AppNames", "PersoEnv", "for", "0")
 
         ' As with ComboBanque, the saved value must be numeric and a valid index for ComboBox3.
-        ComboBox3.SelectedIndex = nsectt2
+        ComboBox3.SelectedIndex = numeroFormat
         Dim CPT4 As Integer
         Dim VECTCP1(30) As String
         Dim VECTCP2(30) As String
@@ -512,19 +512,19 @@ Partial Public Class Form1
 
 
         IMPRIMANTE = GetSetting("AppNames", "nsect", "IM", "")
-        Dim inspection As Boolean = False
-        Dim InstalledPrinter As [String]
+        Dim imprimanteInstallee As Boolean = False
+        Dim InstalledPrinter As String
 
         If IMPRIMANTE <> "" Then
             ' The saved printer is used only if it is still installed. Otherwise the default
             ' printer from a new PrintDocument is taken.
             For Each InstalledPrinter In System.Drawing.Printing.PrinterSettings.InstalledPrinters
                 If InstalledPrinter = IMPRIMANTE Then
-                    inspection = True
+                    imprimanteInstallee = True
                 End If
             Next
         End If
-        If IMPRIMANTE = "" Or inspection = False Then
+        If IMPRIMANTE = "" Or imprimanteInstallee = False Then
             Dim TROUVE_IMPRIMANTE_PAR_DEFAUT As System.Drawing.Printing.PrintDocument = New System.Drawing.Printing.PrintDocument()
             IMPRIMANTE = TROUVE_IMPRIMANTE_PAR_DEFAUT.PrinterSettings.PrinterName
         End If
@@ -535,7 +535,6 @@ Partial Public Class Form1
         FONTData = GetSetting("AppNames", "font", "nom", "")
 
         If FONTData <> "" Then
-            Dim mvarNewFontInstance As Font
             ' Recreate the font.
 
             Dim fontconverter As System.ComponentModel.TypeConverter = System.ComponentModel.TypeDescriptor.GetConverter(GetType(Font))
@@ -544,8 +543,7 @@ Partial Public Class Form1
                 ' The font is stored as an invariant string from the Font TypeConverter. Any
                 ' conversion failure falls back to Arial 11.
                 If fontconverter.CanConvertFrom(FONTData.GetType) Then
-                    mvarNewFontInstance = DirectCast(fontconverter.ConvertFromInvariantString(FONTData), Font)
-                    FONTCHOISIE = mvarNewFontInstance
+                    FONTCHOISIE = DirectCast(fontconverter.ConvertFromInvariantString(FONTData), Font)
                 Else
                     FONTCHOISIE = New Font("arial", 11)
                 End If
@@ -575,28 +573,25 @@ Partial Public Class Form1
         End If
 
 
-        Dim repertoiree As String
+        Dim repertoireDonnees As String
 
-        Dim AppDataa As String
-        AppDataa = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
-
-        If My.Computer.FileSystem.DirectoryExists(AppDataa & "\Cheque-Express\Data") Then
+        If My.Computer.FileSystem.DirectoryExists(AppData1 & "\Cheque-Express\Data") Then
         Else
-            Dim usera_individuel As System.IO.DirectoryInfo = New System.IO.DirectoryInfo(AppDataa)
-            usera_individuel.CreateSubdirectory("Cheque-Express\Data")
+            Dim dossierLocal As System.IO.DirectoryInfo = New System.IO.DirectoryInfo(AppData1)
+            dossierLocal.CreateSubdirectory("Cheque-Express\Data")
         End If
 
         ' The history database is copied only when absent. An existing file is never overwritten,
         ' so past records are kept.
-        If My.Computer.FileSystem.FileExists(AppDataa & "\Cheque-Express\Data\historique.mdb") Then
+        If My.Computer.FileSystem.FileExists(AppData1 & "\Cheque-Express\Data\historique.mdb") Then
         Else
-            My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\historique.mdb", AppDataa & "\Cheque-Express\Data\historique.mdb", False)
+            My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\historique.mdb", AppData1 & "\Cheque-Express\Data\historique.mdb", False)
         End If
 
 
-        repertoiree = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\Cheque-Express\Data"
+        repertoireDonnees = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\Cheque-Express\Data"
         ' The Jet 4.0 OLE DB provider is available only to 32-bit processes.
-        CNXSTRING = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & repertoiree & "\historique.mdb"
+        CNXSTRING = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & repertoireDonnees & "\historique.mdb"
 
         PictureBox2.Size = PictureBox1.Size
         PictureBox4b.Size = PictureBox4.Size
