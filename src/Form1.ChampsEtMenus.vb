@@ -143,13 +143,13 @@ Partial Public Class Form1
     Private Sub Liste_KeyDown(sender As Object, e As KeyEventArgs) Handles CBNumCompte.KeyDown, CBNomTitulaire.KeyDown, ComboBox2.KeyDown, ComboBox2a.KeyDown, ComboBox2b.KeyDown, ComboDest1.KeyDown, ComboDest2.KeyDown, ComboDest3.KeyDown, ComboDest4.KeyDown, ComboDest5.KeyDown
         If e.KeyCode = Keys.Delete Then
             Dim liste As ComboBox = CType(sender, ComboBox)
-            Dim chosedans As String = CType(liste.SelectedItem, String)
-            If chosedans <> vbNullString Then
-                If chosedans = liste.SelectedText Or liste.SelectionLength = 0 Then
-                    Dim resulti As DialogResult = MessageBox.Show("Voulez-vous supprimer de la liste la ligne : " & chosedans, NOMPROGRAMME, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
-                    If resulti = DialogResult.No Then Exit Sub
-                    supprimer_reg(chosedans, "AppNames", ReglageDeListe(liste)(0), ReglageDeListe(liste)(1))
-                    liste.Items.Remove(chosedans)
+            Dim ligne As String = CType(liste.SelectedItem, String)
+            If ligne <> vbNullString Then
+                If ligne = liste.SelectedText Or liste.SelectionLength = 0 Then
+                    Dim reponse As DialogResult = MessageBox.Show("Voulez-vous supprimer de la liste la ligne : " & ligne, NOMPROGRAMME, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
+                    If reponse = DialogResult.No Then Exit Sub
+                    supprimer_reg(ligne, "AppNames", ReglageDeListe(liste)(0), ReglageDeListe(liste)(1))
+                    liste.Items.Remove(ligne)
                 End If
             End If
         End If

@@ -141,12 +141,11 @@ Partial Public Class Form1
         hauteur_du_texte = 12.598425
 
         If CheckBox2.Checked = True Then
-            Dim x, y, h As Single
+            Dim x, y As Single
             ' Val reads only a period as the decimal separator and yields 0 for non-numeric text,
             ' so a damaged setting puts the item at 0 mm instead of failing.
             x = CSng(Val(GetSetting("AppNames", "ReglDos", "ncg", "35")))
             y = CSng(Val(GetSetting("AppNames", "ReglDos", "nch", "20")))
-            h = 80
             ' Positions are stored in millimetres. Dividing by 2.54 and multiplying by 10 turns
             ' them into hundredths of an inch, the default printer page unit; for example, 35 mm
             ' becomes 137.8. The unprintable offset is subtracted because drawing starts at the
@@ -215,9 +214,9 @@ Partial Public Class Form1
             largeur_image = hauteur_image * (PictureBox4.Image.Width / PictureBox4.Image.Height)
             ' Unlike the positions, the scale factor goes through CSng, which follows the current
             ' culture's decimal separator and throws on non-numeric text.
-            Dim chevl As Single = CSng((GetSetting("AppNames", "gen", "siech", "1")))
-            hauteur_image = hauteur_image * chevl
-            largeur_image = largeur_image * chevl
+            Dim echelle As Single = CSng(GetSetting("AppNames", "gen", "siech", "1"))
+            hauteur_image = hauteur_image * echelle
+            largeur_image = largeur_image * echelle
 
             Dim altitude, abscisse As Single
             altitude = CSng((y + DECY) / 2.54 * (10)) - marge_physique_haute
@@ -260,10 +259,9 @@ Partial Public Class Form1
         hauteur_du_texte = 12.598425
         Dim h_totale As Single = 80
         If CheckBox2.Checked = True Then
-            Dim x, y, h As Single
+            Dim x, y As Single
             x = CSng(Val(GetSetting("AppNames", "ReglDos", "ncg", "35")))
             y = CSng(Val(GetSetting("AppNames", "ReglDos", "nch", "20")))
-            h = 80
             Dim texte As String = LBNumCompte.Text
             ' The page is given a quarter turn. The stored height, measured back from h_totale (80
             ' mm), becomes the horizontal position, and the stored left position becomes the
@@ -275,7 +273,6 @@ Partial Public Class Form1
             Dessiner(e.Graphics, New PointF(CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute), True, Sub() e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, 0, 0))
 
             x = x + 42
-            y = y
 
             texte = CBNumCompte.Text
             y_trans = h_totale - (y + DECY + DECY_Laser)
@@ -293,7 +290,6 @@ Partial Public Class Form1
             Dim x_trans As Single = x + DECX
             Dessiner(e.Graphics, New PointF(CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute), True, Sub() e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, 0, 0))
             x = x + 42
-            y = y
             texte = CBNomTitulaire.Text
             y_trans = h_totale - (y + DECY + DECY_Laser)
             x_trans = x + DECX
@@ -309,7 +305,6 @@ Partial Public Class Form1
             Dim x_trans As Single = x + DECX
             Dessiner(e.Graphics, New PointF(CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute), True, Sub() e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, 0, 0))
             x = x + 42
-            y = y
             texte = TBDate.Text
             y_trans = h_totale - (y + DECY + DECY_Laser)
             x_trans = x + DECX
@@ -326,7 +321,6 @@ Partial Public Class Form1
             Dim x_trans As Single = x + DECX
             Dessiner(e.Graphics, New PointF(CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute), True, Sub() e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, 0, 0))
             x = x + 42
-            y = y
             texte = TBComment1.Text
             y_trans = h_totale - (y + DECY + DECY_Laser)
             x_trans = x + DECX
@@ -341,7 +335,6 @@ Partial Public Class Form1
             Dim x_trans As Single = x + DECX
             Dessiner(e.Graphics, New PointF(CSng((y_trans) / 2.54 * (10)) - marge_physique_gauche, CSng((x_trans) / 2.54 * (10)) - marge_physique_haute), True, Sub() e.Graphics.DrawString(texte, FONTCHOISIE, Brushes.Black, 0, 0))
             x = x + 42
-            y = y
             texte = TBComment2.Text
             y_trans = h_totale - (y + DECY + DECY_Laser)
             x_trans = x + DECX
@@ -360,15 +353,13 @@ Partial Public Class Form1
             bm = PictureBox4.Image
             Me.PictureBox4b.Image = bm.GetThumbnailImage(PictureBox4.Image.Width, PictureBox4.Image.Height, Nothing, System.IntPtr.Zero)
 
-            Me.PictureBox4b.Image = bm.GetThumbnailImage(PictureBox4.Image.Width, PictureBox4.Image.Height, Nothing, System.IntPtr.Zero)
-
             Dim hauteur_image, largeur_image As Single
             hauteur_image = 70
             largeur_image = hauteur_image * (PictureBox4.Image.Width / PictureBox4.Image.Height)
-            Dim chevl As Single = CSng((GetSetting("AppNames", "gen", "siech", "1")))
+            Dim echelle As Single = CSng(GetSetting("AppNames", "gen", "siech", "1"))
 
-            hauteur_image = hauteur_image * chevl
-            largeur_image = largeur_image * chevl
+            hauteur_image = hauteur_image * echelle
+            largeur_image = largeur_image * echelle
 
             ' The three points are the destination's upper-left, upper-right and lower-left
             ' corners. The top edge runs downward by largeur_image and the left edge runs leftward
@@ -509,9 +500,9 @@ Partial Public Class Form1
             ' signature, it gets no text-height shift.
             hauteur_image = 60
             largeur_image = hauteur_image * (PictureBox5.Image.Width / PictureBox5.Image.Height)
-            Dim chevl As Single = CSng((GetSetting("AppNames", "genenv", "loech", "1")))
-            hauteur_image = hauteur_image * chevl
-            largeur_image = largeur_image * chevl
+            Dim echelle As Single = CSng(GetSetting("AppNames", "genenv", "loech", "1"))
+            hauteur_image = hauteur_image * echelle
+            largeur_image = largeur_image * echelle
             Dim altitude, abscisse As Single
             abscisse = CSng((x) / 2.54 * (10)) - marge_physique_gauche
             altitude = CSng((y) / 2.54 * (10)) - marge_physique_haute
@@ -528,19 +519,19 @@ Partial Public Class Form1
 
     Private Sub ComboBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox1.KeyDown
         If e.KeyCode = Keys.Delete Then
-            Dim chosedans As String = CType(ComboBox1.SelectedItem, String)
+            Dim ligne As String = CType(ComboBox1.SelectedItem, String)
             ' In VB an absent item compares equal to vbNullString, so both no selection and an
             ' empty item skip deletion.
-            If chosedans <> vbNullString Then
+            If ligne <> vbNullString Then
                 ' The prompt appears only when the selected text is the whole item or nothing is
                 ' selected. Delete on a partial text selection shows no prompt.
-                If chosedans = ComboBox1.SelectedText Or ComboBox1.SelectionLength = 0 Then
-                    Dim resulti As DialogResult = MessageBox.Show("Voulez-vous supprimer de la liste la ligne : " & chosedans, NOMPROGRAMME, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
-                    If resulti = DialogResult.No Then Exit Sub
+                If ligne = ComboBox1.SelectedText Or ComboBox1.SelectionLength = 0 Then
+                    Dim reponse As DialogResult = MessageBox.Show("Voulez-vous supprimer de la liste la ligne : " & ligne, NOMPROGRAMME, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
+                    If reponse = DialogResult.No Then Exit Sub
                     ' The saved setting is removed before the list entry. Answering No leaves both
                     ' untouched.
-                    supprimer_reg(chosedans, "AppNames", "PersoEnv", "exp1")
-                    ComboBox1.Items.Remove(chosedans)
+                    supprimer_reg(ligne, "AppNames", "PersoEnv", "exp1")
+                    ComboBox1.Items.Remove(ligne)
                 End If
             End If
         End If

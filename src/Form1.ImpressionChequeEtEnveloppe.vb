@@ -186,8 +186,8 @@ Partial Public Class Form1
         If CheckBox1.Checked = True Then
             Dim bm As System.Drawing.Bitmap = PictureBox1.Image
             ' 70 hundredths of an inch high, the width after the image, both scaled by gen/siech.
-            Dim chevl As Single = CSng((GetSetting("AppNames", "gen", "siech", "1")))
-            Dim hauteur_image As Single = 70 * chevl
+            Dim echelle As Single = CSng(GetSetting("AppNames", "gen", "siech", "1"))
+            Dim hauteur_image As Single = 70 * echelle
             Dim largeur_image As Single = hauteur_image * (bm.Width / bm.Height)
             Dim p As PointF = Point_Cheque(reglages.LireReglageBanque(banque, "SG"), reglages.LireReglageBanque(banque, "SH"), vertical)
             Dessiner(e.Graphics, p, vertical, Sub() e.Graphics.DrawImage(bm, 0, 0, largeur_image, hauteur_image))
@@ -312,8 +312,8 @@ Partial Public Class Form1
 
         If CheckBox8.Checked = True Then
             Dim bm As System.Drawing.Bitmap = PictureBox5.Image
-            Dim chevl As Single = CSng((GetSetting("AppNames", "genenv", "loech", "1")))
-            Dim hauteur_image As Single = 60 * chevl
+            Dim echelle As Single = CSng(GetSetting("AppNames", "genenv", "loech", "1"))
+            Dim hauteur_image As Single = 60 * echelle
             Dim largeur_image As Single = hauteur_image * (bm.Width / bm.Height)
             Dim p As PointF = tourner(CSng(Val(GetSetting("AppNames", "genenv", "log", "6"))), CSng(Val(GetSetting("AppNames", "genenv", "loh", "6"))))
             Dessiner(e.Graphics, p, True, Sub() e.Graphics.DrawImage(bm, 0, 0, largeur_image, hauteur_image))

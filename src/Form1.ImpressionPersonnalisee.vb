@@ -5,7 +5,6 @@ Imports System.Data.OleDb
 
 
 #Disable Warning BC42016 ' Conversion de 'Double' en 'Single'.
-#Disable Warning BC42016 ' Conversion de 'Double' en 'Single'.
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
@@ -118,74 +117,64 @@ Partial Public Class Form1
         Dim x1 As Single = Val(GetSetting("AppNames", "RegPers", "c1x", "10")) + DECX + DECX_Laser
         Dim y1 As Single = Val(GetSetting("AppNames", "RegPers", "c1y", "15")) + DECY
         If CheckBox16.Checked = True Then
-            Dim zz = TextBox6.Text
             ' mm / 2.54 * 10 converts to hundredths of an inch. Example: 10 mm gives 39.37. All
             ' ten fields use the same formula and only differ in setting keys and controls.
-            e.Graphics.DrawString(zz, FONTCHOISIE, Brushes.Black, x1 / 2.54 * 10 - marge_physique_gauche, y1 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
+            e.Graphics.DrawString(TextBox6.Text, FONTCHOISIE, Brushes.Black, x1 / 2.54 * 10 - marge_physique_gauche, y1 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
         End If
 
         Dim x2 As Single = Val(GetSetting("AppNames", "RegPers", "c2x", "80")) + DECX + DECX_Laser
         Dim y2 As Single = Val(GetSetting("AppNames", "RegPers", "c2y", "15")) + DECY
         If CheckBox17.Checked = True Then
-            Dim zz = TextBox7.Text
-            e.Graphics.DrawString(zz, FONTCHOISIE, Brushes.Black, x2 / 2.54 * 10 - marge_physique_gauche, y2 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
+            e.Graphics.DrawString(TextBox7.Text, FONTCHOISIE, Brushes.Black, x2 / 2.54 * 10 - marge_physique_gauche, y2 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
         End If
 
         Dim x3 As Single = Val(GetSetting("AppNames", "RegPers", "c3x", "10")) + DECX + DECX_Laser
         Dim y3 As Single = Val(GetSetting("AppNames", "RegPers", "c3y", "30")) + DECY
         If CheckBox18.Checked = True Then
-            Dim zz = TextBox8.Text
-            e.Graphics.DrawString(zz, FONTCHOISIE, Brushes.Black, x3 / 2.54 * 10 - marge_physique_gauche, y3 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
+            e.Graphics.DrawString(TextBox8.Text, FONTCHOISIE, Brushes.Black, x3 / 2.54 * 10 - marge_physique_gauche, y3 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
         End If
 
         Dim x4 As Single = Val(GetSetting("AppNames", "RegPers", "c4x", "80")) + DECX + DECX_Laser
         Dim y4 As Single = Val(GetSetting("AppNames", "RegPers", "c4y", "30")) + DECY
         If CheckBox19.Checked = True Then
-            Dim zz = TextBox9.Text
-            e.Graphics.DrawString(zz, FONTCHOISIE, Brushes.Black, x4 / 2.54 * 10 - marge_physique_gauche, y4 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
+            e.Graphics.DrawString(TextBox9.Text, FONTCHOISIE, Brushes.Black, x4 / 2.54 * 10 - marge_physique_gauche, y4 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
         End If
 
         Dim x5 As Single = Val(GetSetting("AppNames", "RegPers", "c5x", "10")) + DECX + DECX_Laser
         Dim y5 As Single = Val(GetSetting("AppNames", "RegPers", "c5y", "45")) + DECY
         If CheckBox20.Checked = True Then
-            Dim zz = TextBox10.Text
-            e.Graphics.DrawString(zz, FONTCHOISIE, Brushes.Black, x5 / 2.54 * 10 - marge_physique_gauche, y5 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
+            e.Graphics.DrawString(TextBox10.Text, FONTCHOISIE, Brushes.Black, x5 / 2.54 * 10 - marge_physique_gauche, y5 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
         End If
 
         Dim x6 As Single = Val(GetSetting("AppNames", "RegPers", "c6x", "80")) + DECX + DECX_Laser
         Dim y6 As Single = Val(GetSetting("AppNames", "RegPers", "c6y", "45")) + DECY
         If CheckBox21.Checked = True Then
-            Dim zz = TextBox11.Text
-            e.Graphics.DrawString(zz, FONTCHOISIE, Brushes.Black, x6 / 2.54 * 10 - marge_physique_gauche, y6 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
+            e.Graphics.DrawString(TextBox11.Text, FONTCHOISIE, Brushes.Black, x6 / 2.54 * 10 - marge_physique_gauche, y6 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
         End If
 
         Dim x7 As Single = Val(GetSetting("AppNames", "RegPers", "c7x", "10")) + DECX + DECX_Laser
         Dim y7 As Single = Val(GetSetting("AppNames", "RegPers", "c7y", "60")) + DECY
         If CheckBox22.Checked = True Then
-            Dim zz = TextBox12.Text
-            e.Graphics.DrawString(zz, FONTCHOISIE, Brushes.Black, x7 / 2.54 * 10 - marge_physique_gauche, y7 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
+            e.Graphics.DrawString(TextBox12.Text, FONTCHOISIE, Brushes.Black, x7 / 2.54 * 10 - marge_physique_gauche, y7 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
         End If
 
         Dim x8 As Single = Val(GetSetting("AppNames", "RegPers", "c8x", "80")) + DECX + DECX_Laser
         Dim y8 As Single = Val(GetSetting("AppNames", "RegPers", "c8y", "60")) + DECY
         If CheckBox23.Checked = True Then
-            Dim zz = TextBox13.Text
-            e.Graphics.DrawString(zz, FONTCHOISIE, Brushes.Black, x8 / 2.54 * 10 - marge_physique_gauche, y8 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
+            e.Graphics.DrawString(TextBox13.Text, FONTCHOISIE, Brushes.Black, x8 / 2.54 * 10 - marge_physique_gauche, y8 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
         End If
 
         Dim x9 As Single = Val(GetSetting("AppNames", "RegPers", "c9x", "10")) + DECX + DECX_Laser
         Dim y9 As Single = Val(GetSetting("AppNames", "RegPers", "c9y", "75")) + DECY
         If CheckBox24.Checked = True Then
-            Dim zz = TextBox14.Text
-            e.Graphics.DrawString(zz, FONTCHOISIE, Brushes.Black, x9 / 2.54 * 10 - marge_physique_gauche, y9 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
+            e.Graphics.DrawString(TextBox14.Text, FONTCHOISIE, Brushes.Black, x9 / 2.54 * 10 - marge_physique_gauche, y9 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
         End If
 
         Dim x10 As Single = Val(GetSetting("AppNames", "RegPers", "c10x", "80")) + DECX + DECX_Laser
         Dim y10 As Single = Val(GetSetting("AppNames", "RegPers", "c10y", "75")) + DECY
         If CheckBox25.Checked = True Then
             ' TextBox15 is also the box checked for the hidden words in Button20_Click.
-            Dim zz = TextBox15.Text
-            e.Graphics.DrawString(zz, FONTCHOISIE, Brushes.Black, x10 / 2.54 * 10 - marge_physique_gauche, y10 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
+            e.Graphics.DrawString(TextBox15.Text, FONTCHOISIE, Brushes.Black, x10 / 2.54 * 10 - marge_physique_gauche, y10 / 2.54 * 10 - marge_physique_haute - dec_haut_txt)
         End If
 
         If CheckBox26.Checked = True Then
