@@ -10,12 +10,12 @@ Partial Public Class reglages
         ' 100, Width 800 and this form 400 wide: (800 + 200 - 400) / 2 = 300.
         Me.Left = (Form1.Width + 2 * Form1.Left - Me.Width) / 2
         Me.Top = (Form1.Height + 2 * Form1.Top - Me.Height) / 2
-        Dim BQRAP As Short
-        BQRAP = CShort(GetSetting("AppNames", "nsect", "BQ", "2"))
+        Dim banque As Short
+        banque = CShort(GetSetting("AppNames", "nsect", "BQ", "2"))
         ' Setting SelectedIndex raises ComboBanque_SelectedIndexChanged, which reloads the bank
         ' fields and writes BQ back. The stored BQ must parse as a Short and fit the combo's item
         ' range, because neither step here is inside a Try.
-        ComboBanque.SelectedIndex = (BQRAP)
+        ComboBanque.SelectedIndex = banque
 
         ' This uses the checkbox state as it stands before the stored LetCheq value is applied
         ' further down.
@@ -27,23 +27,23 @@ Partial Public Class reglages
 
             ' Each settings group has its own Try. The first bad value ends that group only, and
             ' the controls after it keep their current values.
-            SommeLet1Gauche.Value = CDec(LireReglageBanque(BQRAP, "SL1G"))
-            SommeLet1Haut.Value = CDec(LireReglageBanque(BQRAP, "SL1H"))
-            SommeLet1Longueur.Value = CDec(LireReglageBanque(BQRAP, "SL1L"))
-            SommeLet2Gauche.Value = CDec(LireReglageBanque(BQRAP, "SL2G"))
-            SommeLet2Haut.Value = CDec(LireReglageBanque(BQRAP, "SL2H"))
-            SommeChiffresGauche.Value = CDec(LireReglageBanque(BQRAP, "SCG"))
-            SommeChiffresHaut.Value = CDec(LireReglageBanque(BQRAP, "SCH"))
+            SommeLet1Gauche.Value = LireReglageBanque(banque, "SL1G")
+            SommeLet1Haut.Value = LireReglageBanque(banque, "SL1H")
+            SommeLet1Longueur.Value = LireReglageBanque(banque, "SL1L")
+            SommeLet2Gauche.Value = LireReglageBanque(banque, "SL2G")
+            SommeLet2Haut.Value = LireReglageBanque(banque, "SL2H")
+            SommeChiffresGauche.Value = LireReglageBanque(banque, "SCG")
+            SommeChiffresHaut.Value = LireReglageBanque(banque, "SCH")
 
-            DestinataireGauche.Value = CDec(LireReglageBanque(BQRAP, "DG"))
-            DestinataireHaut.Value = CDec(LireReglageBanque(BQRAP, "DH"))
-            LieuGauche.Value = CDec(LireReglageBanque(BQRAP, "LG"))
-            LieuHaut.Value = CDec(LireReglageBanque(BQRAP, "LH"))
-            DateGauche.Value = CDec(LireReglageBanque(BQRAP, "DAG"))
-            DateHaut.Value = CDec(LireReglageBanque(BQRAP, "DAH"))
+            DestinataireGauche.Value = LireReglageBanque(banque, "DG")
+            DestinataireHaut.Value = LireReglageBanque(banque, "DH")
+            LieuGauche.Value = LireReglageBanque(banque, "LG")
+            LieuHaut.Value = LireReglageBanque(banque, "LH")
+            DateGauche.Value = LireReglageBanque(banque, "DAG")
+            DateHaut.Value = LireReglageBanque(banque, "DAH")
 
-            SignatureGauche.Value = CDec(LireReglageBanque(BQRAP, "SG"))
-            SignatureHaut.Value = CDec(LireReglageBanque(BQRAP, "SH"))
+            SignatureGauche.Value = LireReglageBanque(banque, "SG")
+            SignatureHaut.Value = LireReglageBanque(banque, "SH")
 
             SignatureEch.Value = CDec(GetSetting("AppNames", "gen", "siech", "1"))
 
@@ -83,7 +83,7 @@ Partial Public Class reglages
             ' The stored QI value is offset by 4 to give a list index. The default "-4" selects
             ' item 0, and a stored "-1" selects item 3. A value that maps outside the list throws
             ' and shows the resolution message.
-            ComboPrintResolution.SelectedIndex = CInt(Val(CDbl(GetSetting("AppNames", "nsect", "QI", "-4")) + 4))
+            ComboPrintResolution.SelectedIndex = CInt(CDbl(GetSetting("AppNames", "nsect", "QI", "-4")) + 4)
             FORMREGLAGELOAD = False
         Catch ex As Exception
             MessageBox.Show("Valeur de résolution incorrecte", Form1.NOMPROGRAMME)
@@ -100,9 +100,6 @@ Partial Public Class reglages
             For Each PrinterName As String In PrinterSettings.InstalledPrinters
                 cboPrinter.Items.Add(PrinterName)
             Next
-            Dim PrinterDocument As New Printing.PrintDocument
-            Dim DefaultPrinter As String = PrinterDocument.PrinterSettings.PrinterName
-            PrinterDocument.Dispose()
 
             If cboPrinter.Items.Count > 0 Then
                 For i = 0 To cboPrinter.Items.Count - 1
@@ -244,33 +241,33 @@ Partial Public Class reglages
         If choix = DialogResult.No Then
             Exit Sub
         End If
-        Dim BQRAP As String
-        BQRAP = ComboBanque.SelectedIndex.ToString
+        Dim banque As String
+        banque = ComboBanque.SelectedIndex.ToString
         Try
             ' Settings for bank N sit in section "nsect" & N, for example "nsect3" for index 3.
             ' DeleteSetting throws when the section does not exist, so that error is ignored.
-            DeleteSetting("AppNames", "nsect" & BQRAP)
+            DeleteSetting("AppNames", "nsect" & banque)
         Catch ex As Exception
         End Try
         ' These fields are read after the deletion, so each control shows what LireReglageBanque
         ' returns once this bank has no stored values. These reads are not inside a Try.
-        SommeLet1Gauche.Value = CDec(LireReglageBanque(CShort(BQRAP), "SL1G"))
-        SommeLet1Haut.Value = CDec(LireReglageBanque(CShort(BQRAP), "SL1H"))
-        SommeLet1Longueur.Value = CDec(LireReglageBanque(CShort(BQRAP), "SL1L"))
-        SommeLet2Gauche.Value = CDec(LireReglageBanque(CShort(BQRAP), "SL2G"))
-        SommeLet2Haut.Value = CDec(LireReglageBanque(CShort(BQRAP), "SL2H"))
-        SommeChiffresGauche.Value = CDec(LireReglageBanque(CShort(BQRAP), "SCG"))
-        SommeChiffresHaut.Value = CDec(LireReglageBanque(CShort(BQRAP), "SCH"))
+        SommeLet1Gauche.Value = LireReglageBanque(CShort(banque), "SL1G")
+        SommeLet1Haut.Value = LireReglageBanque(CShort(banque), "SL1H")
+        SommeLet1Longueur.Value = LireReglageBanque(CShort(banque), "SL1L")
+        SommeLet2Gauche.Value = LireReglageBanque(CShort(banque), "SL2G")
+        SommeLet2Haut.Value = LireReglageBanque(CShort(banque), "SL2H")
+        SommeChiffresGauche.Value = LireReglageBanque(CShort(banque), "SCG")
+        SommeChiffresHaut.Value = LireReglageBanque(CShort(banque), "SCH")
 
-        DestinataireGauche.Value = CDec(LireReglageBanque(CShort(BQRAP), "DG"))
-        DestinataireHaut.Value = CDec(LireReglageBanque(CShort(BQRAP), "DH"))
-        LieuGauche.Value = CDec(LireReglageBanque(CShort(BQRAP), "LG"))
-        LieuHaut.Value = CDec(LireReglageBanque(CShort(BQRAP), "LH"))
-        DateGauche.Value = CDec(LireReglageBanque(CShort(BQRAP), "DAG"))
-        DateHaut.Value = CDec(LireReglageBanque(CShort(BQRAP), "DAH"))
+        DestinataireGauche.Value = LireReglageBanque(CShort(banque), "DG")
+        DestinataireHaut.Value = LireReglageBanque(CShort(banque), "DH")
+        LieuGauche.Value = LireReglageBanque(CShort(banque), "LG")
+        LieuHaut.Value = LireReglageBanque(CShort(banque), "LH")
+        DateGauche.Value = LireReglageBanque(CShort(banque), "DAG")
+        DateHaut.Value = LireReglageBanque(CShort(banque), "DAH")
 
-        SignatureGauche.Value = CDec(LireReglageBanque(CShort(BQRAP), "SG"))
-        SignatureHaut.Value = CDec(LireReglageBanque(CShort(BQRAP), "SH"))
+        SignatureGauche.Value = LireReglageBanque(CShort(banque), "SG")
+        SignatureHaut.Value = LireReglageBanque(CShort(banque), "SH")
 
         Try
             ' Only the siech key is removed, so the read below falls back to its default of "1".
@@ -286,8 +283,8 @@ Partial Public Class reglages
         Form1.DECY_LETTRE_CHEQUE = 0
         CheckBoxImpressionLettreCheque.Checked = False
         ' The values 216 and 35 must match the defaults used when the form loads.
-        NumericUpDecalV.Value = CDec("216")
-        NumericUpDecalH.Value = CDec("35")
+        NumericUpDecalV.Value = 216
+        NumericUpDecalH.Value = 35
     End Sub
 
     ''' <summary>
@@ -347,23 +344,23 @@ Partial Public Class reglages
         ' Conversion errors are dropped silently here. Fields after a bad one keep the values of
         ' the previously shown bank.
         Try
-            SommeLet1Gauche.Value = CDec(LireReglageBanque(bq, "SL1G"))
-            SommeLet1Haut.Value = CDec(LireReglageBanque(bq, "SL1H"))
-            SommeLet1Longueur.Value = CDec(LireReglageBanque(bq, "SL1L"))
-            SommeLet2Gauche.Value = CDec(LireReglageBanque(bq, "SL2G"))
-            SommeLet2Haut.Value = CDec(LireReglageBanque(bq, "SL2H"))
-            SommeChiffresGauche.Value = CDec(LireReglageBanque(bq, "SCG"))
-            SommeChiffresHaut.Value = CDec(LireReglageBanque(bq, "SCH"))
+            SommeLet1Gauche.Value = LireReglageBanque(bq, "SL1G")
+            SommeLet1Haut.Value = LireReglageBanque(bq, "SL1H")
+            SommeLet1Longueur.Value = LireReglageBanque(bq, "SL1L")
+            SommeLet2Gauche.Value = LireReglageBanque(bq, "SL2G")
+            SommeLet2Haut.Value = LireReglageBanque(bq, "SL2H")
+            SommeChiffresGauche.Value = LireReglageBanque(bq, "SCG")
+            SommeChiffresHaut.Value = LireReglageBanque(bq, "SCH")
 
-            DestinataireGauche.Value = CDec(LireReglageBanque(bq, "DG"))
-            DestinataireHaut.Value = CDec(LireReglageBanque(bq, "DH"))
-            LieuGauche.Value = CDec(LireReglageBanque(bq, "LG"))
-            LieuHaut.Value = CDec(LireReglageBanque(bq, "LH"))
-            DateGauche.Value = CDec(LireReglageBanque(bq, "DAG"))
-            DateHaut.Value = CDec(LireReglageBanque(bq, "DAH"))
+            DestinataireGauche.Value = LireReglageBanque(bq, "DG")
+            DestinataireHaut.Value = LireReglageBanque(bq, "DH")
+            LieuGauche.Value = LireReglageBanque(bq, "LG")
+            LieuHaut.Value = LireReglageBanque(bq, "LH")
+            DateGauche.Value = LireReglageBanque(bq, "DAG")
+            DateHaut.Value = LireReglageBanque(bq, "DAH")
 
-            SignatureGauche.Value = CDec(LireReglageBanque(bq, "SG"))
-            SignatureHaut.Value = CDec(LireReglageBanque(bq, "SH"))
+            SignatureGauche.Value = LireReglageBanque(bq, "SG")
+            SignatureHaut.Value = LireReglageBanque(bq, "SH")
         Catch ex As Exception
         End Try
     End Sub

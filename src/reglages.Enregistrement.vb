@@ -24,8 +24,8 @@ Partial Public Class reglages
 
         ' The bank index is stored, and it also becomes the suffix of the per-bank layout section.
         ' Index 2 writes to "nsect2", and no selection writes to "nsect-1".
-        Dim f As String = Me.ComboBanque.SelectedIndex.ToString
-        SaveSetting("AppNames", "nsect", "BQ", f)
+        Dim banque As String = Me.ComboBanque.SelectedIndex.ToString
+        SaveSetting("AppNames", "nsect", "BQ", banque)
 
         'configuration de la fonte sauvé ici car  ouverture et fermeture 'setting' reéxcutent ce code là
         Try
@@ -37,7 +37,7 @@ Partial Public Class reglages
             ' If the font cannot be turned into a string, or conversion throws, the previous font
             ' setting is left as it was.
             If converter.CanConvertTo(GetType(System.String)) Then
-                s = converter.ConvertToInvariantString(CType(Form1.FONTCHOISIE, Object))
+                s = converter.ConvertToInvariantString(Form1.FONTCHOISIE)
                 SaveSetting("AppNames", "font", "nom", s)
             End If
         Catch ex As Exception
@@ -71,28 +71,28 @@ Partial Public Class reglages
         SaveSetting("AppNames", "gen", "decy", NumericUpDown28.Value.ToString)
 
         ' The signature scale is also shared across banks. The positions below are stored per bank
-        ' under the "nsect" & f section.
+        ' under the "nsect" & banque section.
         SaveSetting("AppNames", "gen", "siech", SignatureEch.Value.ToString)
         ' Decimal values are written with ToString, which uses the current culture's number
         ' format.
-        SaveSetting("AppNames", "nsect" & f, "SL1G", SommeLet1Gauche.Value.ToString)
-        SaveSetting("AppNames", "nsect" & f, "SL1H", SommeLet1Haut.Value.ToString)
-        SaveSetting("AppNames", "nsect" & f, "SL1L", SommeLet1Longueur.Value.ToString)
-        SaveSetting("AppNames", "nsect" & f, "SL2G", SommeLet2Gauche.Value.ToString)
-        SaveSetting("AppNames", "nsect" & f, "SL2H", SommeLet2Haut.Value.ToString)
-        SaveSetting("AppNames", "nsect" & f, "SCG", SommeChiffresGauche.Value.ToString)
-        SaveSetting("AppNames", "nsect" & f, "SCH", SommeChiffresHaut.Value.ToString)
-        SaveSetting("AppNames", "nsect" & f, "DG", DestinataireGauche.Value.ToString)
-        SaveSetting("AppNames", "nsect" & f, "DH", DestinataireHaut.Value.ToString)
-        SaveSetting("AppNames", "nsect" & f, "LG", LieuGauche.Value.ToString)
-        SaveSetting("AppNames", "nsect" & f, "LH", LieuHaut.Value.ToString)
-        SaveSetting("AppNames", "nsect" & f, "DAG", DateGauche.Value.ToString)
-        SaveSetting("AppNames", "nsect" & f, "DAH", DateHaut.Value.ToString)
-        SaveSetting("AppNames", "nsect" & f, "SG", SignatureGauche.Value.ToString)
-        SaveSetting("AppNames", "nsect" & f, "SH", SignatureHaut.Value.ToString)
+        SaveSetting("AppNames", "nsect" & banque, "SL1G", SommeLet1Gauche.Value.ToString)
+        SaveSetting("AppNames", "nsect" & banque, "SL1H", SommeLet1Haut.Value.ToString)
+        SaveSetting("AppNames", "nsect" & banque, "SL1L", SommeLet1Longueur.Value.ToString)
+        SaveSetting("AppNames", "nsect" & banque, "SL2G", SommeLet2Gauche.Value.ToString)
+        SaveSetting("AppNames", "nsect" & banque, "SL2H", SommeLet2Haut.Value.ToString)
+        SaveSetting("AppNames", "nsect" & banque, "SCG", SommeChiffresGauche.Value.ToString)
+        SaveSetting("AppNames", "nsect" & banque, "SCH", SommeChiffresHaut.Value.ToString)
+        SaveSetting("AppNames", "nsect" & banque, "DG", DestinataireGauche.Value.ToString)
+        SaveSetting("AppNames", "nsect" & banque, "DH", DestinataireHaut.Value.ToString)
+        SaveSetting("AppNames", "nsect" & banque, "LG", LieuGauche.Value.ToString)
+        SaveSetting("AppNames", "nsect" & banque, "LH", LieuHaut.Value.ToString)
+        SaveSetting("AppNames", "nsect" & banque, "DAG", DateGauche.Value.ToString)
+        SaveSetting("AppNames", "nsect" & banque, "DAH", DateHaut.Value.ToString)
+        SaveSetting("AppNames", "nsect" & banque, "SG", SignatureGauche.Value.ToString)
+        SaveSetting("AppNames", "nsect" & banque, "SH", SignatureHaut.Value.ToString)
         ' This is set only after the bank's layout is stored. Any handler on the main window's
         ' bank list therefore runs with the new values already saved.
-        Form1.ComboBanque.SelectedIndex = CInt(f)
+        Form1.ComboBanque.SelectedIndex = CInt(banque)
 
         ' Letter-cheque printing forces vertical printing off and switches the main window to its
         ' horizontal view.
