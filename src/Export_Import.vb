@@ -31,8 +31,7 @@ Public Class Export_Import
 
             Try
                 ' Export JSON
-                Dim REGISTRY_CONTENT_SUCCESS = ExportRegistryKey(Registry.CurrentUser, basePath)
-                Dim jsonOutput As String = JsonConvert.SerializeObject(REGISTRY_CONTENT_SUCCESS, Formatting.Indented)
+                Dim jsonOutput As String = JsonConvert.SerializeObject(ExportRegistryKey(Registry.CurrentUser, basePath), Formatting.Indented)
 
                 ' Écriture du fichier
                 File.WriteAllText(filePath, jsonOutput)
@@ -123,7 +122,7 @@ Public Class Export_Import
             ' Parsing du JSON
             ' Strings are read as they are: a date-like text stays text.
             Dim json = JObject.Load(New JsonTextReader(New StringReader(jsonContent)) With {.DateParseHandling = DateParseHandling.None})
-            Dim dict As Dictionary(Of String, Object) = ConvertJObjectToDictionary(CType(json, JObject))
+            Dim dict As Dictionary(Of String, Object) = ConvertJObjectToDictionary(json)
 
             ' Import dans le registre
             ImportRegistryKey(Registry.CurrentUser, basePath, dict)
