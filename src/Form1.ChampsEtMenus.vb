@@ -19,9 +19,6 @@ Partial Public Class Form1
 #Region "Chèque"
 
     ''' <summary>
-    ''' Shows OpenFileDialog1 for an image and returns the file chosen, or "" when cancelled.
-    ''' </summary>
-    ''' <summary>
     ''' A logo chosen by the user shows in its picture box and is kept under section/cle, as
     ''' Form1_Load reads it. A file that is no image leaves the box as it was.
     ''' </summary>
@@ -35,6 +32,9 @@ Partial Public Class Form1
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Shows OpenFileDialog1 for an image and returns the file chosen, or "" when cancelled.
+    ''' </summary>
     Private Function ChoisirImage() As String
         OpenFileDialog1.FileName = ""
         OpenFileDialog1.Filter = "Images|*.bmp;*.jpg;*.jpeg;*.gif;*.png|Tous les fichiers|*.*"

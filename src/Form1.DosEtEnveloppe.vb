@@ -3,7 +3,7 @@ Imports System.Drawing
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "Impression moins chère "
+#Region "Dos de chèque"
     Private Sub Lancer_Apercu_Dos()
         ' This runs before the licence check, so it happens even when STATUTLICENCE = 2.
         Lancer_Apercu_mini()

@@ -631,7 +631,7 @@ Partial Public Class Form1
         End Try
     End Function
 
-    Private Sub Button24_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button24_Click(sender As Object, e As EventArgs)
         MsgBox("DECX_LETTRE_CHEQUE=" & DECX_LETTRE_CHEQUE & vbCrLf & "DECY_LETTRE_CHEQUE=" & DECY_LETTRE_CHEQUE)
     End Sub
 
